@@ -19,7 +19,7 @@ Partial Public Class wsMainSoapClient
     ''' with no parsing or format check here. The result is raw bytes, not a DataSet, and the
     ''' caller must turn them back into data.
     ''' </summary>
-    Public Function SearchSelfInvoicesForPeriod2(ByVal strDealerCode As String, ByVal CutOffDate As Date, ByVal IgnoreDate As Boolean, ByVal DealerCategoryID As Integer, ByVal DealerIDs As String, ByVal CalledFromSelfBill As Boolean, ByVal WithoutSourceTables As Boolean, ByVal strGreaterThan As String, ByVal strLessThan As String) As Byte() Implements EmailReaderService.ws.wsMainSoap.SearchSelfInvoicesForPeriod2
+    Public Function SearchSelfInvoicesForPeriod2(ByVal strDealerCode As String, ByVal CutOffDate As Date, ByVal IgnoreDate As Boolean, ByVal DealerCategoryID As Integer, ByVal DealerIDs As String, ByVal CalledFromSelfBill As Boolean, ByVal WithoutSourceTables As Boolean, ByVal strGreaterThan As String, ByVal strLessThan As String) As Byte()
         Dim inValue As EmailReaderService.ws.SearchSelfInvoicesForPeriodWithRange = New EmailReaderService.ws.SearchSelfInvoicesForPeriodWithRange()
         inValue.strDealerCode = strDealerCode
         inValue.CutOffDate = CutOffDate
@@ -56,7 +56,7 @@ Partial Public Class wsMainSoapClient
     ''' value. The request is filled in before the task is returned, so later changes to the
     ''' caller's variables do not affect what is sent.
     ''' </summary>
-    Public Function SearchSelfInvoicesForPeriod2Async(ByVal strDealerCode As String, ByVal CutOffDate As Date, ByVal IgnoreDate As Boolean, ByVal DealerCategoryID As Integer, ByVal DealerIDs As String, ByVal CalledFromSelfBill As Boolean, ByVal WithoutSourceTables As Boolean, ByVal strGreaterThan As String, ByVal strLessThan As String) As System.Threading.Tasks.Task(Of EmailReaderService.ws.SearchSelfInvoicesForPeriodWithRange1) Implements EmailReaderService.ws.wsMainSoap.SearchSelfInvoicesForPeriod2Async
+    Public Function SearchSelfInvoicesForPeriod2Async(ByVal strDealerCode As String, ByVal CutOffDate As Date, ByVal IgnoreDate As Boolean, ByVal DealerCategoryID As Integer, ByVal DealerIDs As String, ByVal CalledFromSelfBill As Boolean, ByVal WithoutSourceTables As Boolean, ByVal strGreaterThan As String, ByVal strLessThan As String) As System.Threading.Tasks.Task(Of EmailReaderService.ws.SearchSelfInvoicesForPeriodWithRange1)
         Dim inValue As EmailReaderService.ws.SearchSelfInvoicesForPeriodWithRange = New EmailReaderService.ws.SearchSelfInvoicesForPeriodWithRange()
         inValue.strDealerCode = strDealerCode
         inValue.CutOffDate = CutOffDate
@@ -95,7 +95,7 @@ Partial Public Class wsMainSoapClient
     ''' Same packing pattern as SearchSelfInvoicesForPeriod2. DealerList is forwarded unchanged,
     ''' and DealerID and DealerCategoryID are always sent because Integers cannot be absent.
     ''' </summary>
-    Public Function SearchSelfInvoicesForFreeTextOnly1(ByVal strDealerCode As String, ByVal DealerID As Integer, ByVal DealerList As String, ByVal DealerCategoryID As Integer) As System.Data.DataSet Implements EmailReaderService.ws.wsMainSoap.SearchSelfInvoicesForFreeTextOnly1
+    Public Function SearchSelfInvoicesForFreeTextOnly1(ByVal strDealerCode As String, ByVal DealerID As Integer, ByVal DealerList As String, ByVal DealerCategoryID As Integer) As System.Data.DataSet
         Dim inValue As EmailReaderService.ws.SearchSelfInvoicesForFreeTextOnlyWithDealerIds = New EmailReaderService.ws.SearchSelfInvoicesForFreeTextOnlyWithDealerIds()
         inValue.strDealerCode = strDealerCode
         inValue.DealerID = DealerID
@@ -116,7 +116,7 @@ Partial Public Class wsMainSoapClient
     ''' Returns the response wrapper task. Read
     ''' SearchSelfInvoicesForFreeTextOnlyWithDealerIdsResult after awaiting it.
     ''' </summary>
-    Public Function SearchSelfInvoicesForFreeTextOnly1Async(ByVal strDealerCode As String, ByVal DealerID As Integer, ByVal DealerList As String, ByVal DealerCategoryID As Integer) As System.Threading.Tasks.Task(Of EmailReaderService.ws.SearchSelfInvoicesForFreeTextOnlyWithDealerIds1) Implements EmailReaderService.ws.wsMainSoap.SearchSelfInvoicesForFreeTextOnly1Async
+    Public Function SearchSelfInvoicesForFreeTextOnly1Async(ByVal strDealerCode As String, ByVal DealerID As Integer, ByVal DealerList As String, ByVal DealerCategoryID As Integer) As System.Threading.Tasks.Task(Of EmailReaderService.ws.SearchSelfInvoicesForFreeTextOnlyWithDealerIds1)
         Dim inValue As EmailReaderService.ws.SearchSelfInvoicesForFreeTextOnlyWithDealerIds = New EmailReaderService.ws.SearchSelfInvoicesForFreeTextOnlyWithDealerIds()
         inValue.strDealerCode = strDealerCode
         inValue.DealerID = DealerID
@@ -148,7 +148,7 @@ Partial Public Class wsMainSoapClient
     ''' that uses the result. The three trailing Booleans are positional, and swapping any two
     ''' of them compiles without warning.
     ''' </summary>
-    Public Function SelfBillCommissionStatmentDetails1(ByVal strDealerCode As String, ByVal CutOffDate As Date, ByVal ignore As Boolean, ByVal strDealerList As String, ByVal CalledFromSelfBill As Boolean, ByVal bInvoiceAF As Boolean, ByVal bGenerateSB As Boolean) As Byte() Implements EmailReaderService.ws.wsMainSoap.SelfBillCommissionStatmentDetails1
+    Public Function SelfBillCommissionStatmentDetails1(ByVal strDealerCode As String, ByVal CutOffDate As Date, ByVal ignore As Boolean, ByVal strDealerList As String, ByVal CalledFromSelfBill As Boolean, ByVal bInvoiceAF As Boolean, ByVal bGenerateSB As Boolean) As Byte()
         Dim inValue As EmailReaderService.ws.SelfBillCommissionStatmentDetailsFromSelfBill = New EmailReaderService.ws.SelfBillCommissionStatmentDetailsFromSelfBill()
         inValue.strDealerCode = strDealerCode
         inValue.CutOffDate = CutOffDate
@@ -170,7 +170,7 @@ Partial Public Class wsMainSoapClient
     ''' Returns the response wrapper task. Read
     ''' SelfBillCommissionStatmentDetailsFromSelfBillResult after awaiting it to get the bytes.
     ''' </summary>
-    Public Function SelfBillCommissionStatmentDetails1Async(ByVal strDealerCode As String, ByVal CutOffDate As Date, ByVal ignore As Boolean, ByVal strDealerList As String, ByVal CalledFromSelfBill As Boolean, ByVal bInvoiceAF As Boolean, ByVal bGenerateSB As Boolean) As System.Threading.Tasks.Task(Of EmailReaderService.ws.SelfBillCommissionStatmentDetailsFromSelfBill1) Implements EmailReaderService.ws.wsMainSoap.SelfBillCommissionStatmentDetails1Async
+    Public Function SelfBillCommissionStatmentDetails1Async(ByVal strDealerCode As String, ByVal CutOffDate As Date, ByVal ignore As Boolean, ByVal strDealerList As String, ByVal CalledFromSelfBill As Boolean, ByVal bInvoiceAF As Boolean, ByVal bGenerateSB As Boolean) As System.Threading.Tasks.Task(Of EmailReaderService.ws.SelfBillCommissionStatmentDetailsFromSelfBill1)
         Dim inValue As EmailReaderService.ws.SelfBillCommissionStatmentDetailsFromSelfBill = New EmailReaderService.ws.SelfBillCommissionStatmentDetailsFromSelfBill()
         inValue.strDealerCode = strDealerCode
         inValue.CutOffDate = CutOffDate
@@ -292,7 +292,7 @@ Partial Public Class wsMainSoapClient
     ''' Three Booleans are interleaved with InvoiceID, so a misordered flag compiles and changes
     ''' which data the service includes. The result is raw bytes, not a DataSet.
     ''' </summary>
-    Public Function DealerReturnReceiveOpenSelectedCompressed(ByVal SaleOrderID As Integer, ByVal GetCustomerInfo As Boolean, ByVal GetInvoiceData As Boolean, ByVal InvoiceID As Integer, ByVal GetSaleData As Boolean, ByVal strDealerCode As String) As Byte() Implements EmailReaderService.ws.wsMainSoap.DealerReturnReceiveOpenSelectedCompressed
+    Public Function DealerReturnReceiveOpenSelectedCompressed(ByVal SaleOrderID As Integer, ByVal GetCustomerInfo As Boolean, ByVal GetInvoiceData As Boolean, ByVal InvoiceID As Integer, ByVal GetSaleData As Boolean, ByVal strDealerCode As String) As Byte()
         Dim inValue As EmailReaderService.ws.DealerReturnReceiveOpenSelectedCompressedRequest = New EmailReaderService.ws.DealerReturnReceiveOpenSelectedCompressedRequest()
         inValue.SaleOrderID = SaleOrderID
         inValue.GetCustomerInfo = GetCustomerInfo
@@ -313,7 +313,7 @@ Partial Public Class wsMainSoapClient
     ''' Returns the response wrapper task. Read DealerReturnReceiveOpenSelectedCompressedResult
     ''' after awaiting it.
     ''' </summary>
-    Public Function DealerReturnReceiveOpenSelectedCompressedAsync(ByVal SaleOrderID As Integer, ByVal GetCustomerInfo As Boolean, ByVal GetInvoiceData As Boolean, ByVal InvoiceID As Integer, ByVal GetSaleData As Boolean, ByVal strDealerCode As String) As System.Threading.Tasks.Task(Of EmailReaderService.ws.DealerReturnReceiveOpenSelectedCompressedResponse) Implements EmailReaderService.ws.wsMainSoap.DealerReturnReceiveOpenSelectedCompressedAsync
+    Public Function DealerReturnReceiveOpenSelectedCompressedAsync(ByVal SaleOrderID As Integer, ByVal GetCustomerInfo As Boolean, ByVal GetInvoiceData As Boolean, ByVal InvoiceID As Integer, ByVal GetSaleData As Boolean, ByVal strDealerCode As String) As System.Threading.Tasks.Task(Of EmailReaderService.ws.DealerReturnReceiveOpenSelectedCompressedResponse)
         Dim inValue As EmailReaderService.ws.DealerReturnReceiveOpenSelectedCompressedRequest = New EmailReaderService.ws.DealerReturnReceiveOpenSelectedCompressedRequest()
         inValue.SaleOrderID = SaleOrderID
         inValue.GetCustomerInfo = GetCustomerInfo
@@ -402,7 +402,7 @@ Partial Public Class wsMainSoapClient
     ''' This returns raw bytes, while DealerReturnDeatailSelect with the same leading arguments
     ''' returns a DataSet. The two are not interchangeable for callers.
     ''' </summary>
-    Public Function DealerReturnDeatailSelectWithDealerInfo(ByVal iDealerReturnID As Integer, ByVal iDealerReturnDetailID As Integer, ByVal bAuthorisedOnly As Boolean, ByVal iDealerID As Integer, ByVal strDealerCode As String) As Byte() Implements EmailReaderService.ws.wsMainSoap.DealerReturnDeatailSelectWithDealerInfo
+    Public Function DealerReturnDeatailSelectWithDealerInfo(ByVal iDealerReturnID As Integer, ByVal iDealerReturnDetailID As Integer, ByVal bAuthorisedOnly As Boolean, ByVal iDealerID As Integer, ByVal strDealerCode As String) As Byte()
         Dim inValue As EmailReaderService.ws.DealerReturnDeatailSelectWithDealerInfoRequest = New EmailReaderService.ws.DealerReturnDeatailSelectWithDealerInfoRequest()
         inValue.iDealerReturnID = iDealerReturnID
         inValue.iDealerReturnDetailID = iDealerReturnDetailID
@@ -422,7 +422,7 @@ Partial Public Class wsMainSoapClient
     ''' Returns the response wrapper task. Read DealerReturnDeatailSelectWithDealerInfoResult
     ''' after awaiting it.
     ''' </summary>
-    Public Function DealerReturnDeatailSelectWithDealerInfoAsync(ByVal iDealerReturnID As Integer, ByVal iDealerReturnDetailID As Integer, ByVal bAuthorisedOnly As Boolean, ByVal iDealerID As Integer, ByVal strDealerCode As String) As System.Threading.Tasks.Task(Of EmailReaderService.ws.DealerReturnDeatailSelectWithDealerInfoResponse) Implements EmailReaderService.ws.wsMainSoap.DealerReturnDeatailSelectWithDealerInfoAsync
+    Public Function DealerReturnDeatailSelectWithDealerInfoAsync(ByVal iDealerReturnID As Integer, ByVal iDealerReturnDetailID As Integer, ByVal bAuthorisedOnly As Boolean, ByVal iDealerID As Integer, ByVal strDealerCode As String) As System.Threading.Tasks.Task(Of EmailReaderService.ws.DealerReturnDeatailSelectWithDealerInfoResponse)
         Dim inValue As EmailReaderService.ws.DealerReturnDeatailSelectWithDealerInfoRequest = New EmailReaderService.ws.DealerReturnDeatailSelectWithDealerInfoRequest()
         inValue.iDealerReturnID = iDealerReturnID
         inValue.iDealerReturnDetailID = iDealerReturnDetailID
@@ -441,7 +441,7 @@ Partial Public Class wsMainSoapClient
     ''' This wrapped overload unwraps and returns a DataSet, unlike
     ''' DealerReturnReceiveOpenSelectedCompressed, which returns bytes.
     ''' </summary>
-    Public Function DealerReturnReceiveOpenSelected1(ByVal DealerReturnID As Integer, ByVal bGetCustomerData As Boolean, ByVal bGetSaleData As Boolean, ByVal strDealerCode As String) As System.Data.DataSet Implements EmailReaderService.ws.wsMainSoap.DealerReturnReceiveOpenSelected1
+    Public Function DealerReturnReceiveOpenSelected1(ByVal DealerReturnID As Integer, ByVal bGetCustomerData As Boolean, ByVal bGetSaleData As Boolean, ByVal strDealerCode As String) As System.Data.DataSet
         Dim inValue As EmailReaderService.ws.DealerReturnReceiveOpenSelectedForNewDealerReturn = New EmailReaderService.ws.DealerReturnReceiveOpenSelectedForNewDealerReturn()
         inValue.DealerReturnID = DealerReturnID
         inValue.bGetCustomerData = bGetCustomerData
@@ -461,7 +461,7 @@ Partial Public Class wsMainSoapClient
     ''' DealerReturnReceiveOpenSelectedForNewDealerReturnResult after awaiting it to get the
     ''' DataSet.
     ''' </summary>
-    Public Function DealerReturnReceiveOpenSelected1Async(ByVal DealerReturnID As Integer, ByVal bGetCustomerData As Boolean, ByVal bGetSaleData As Boolean, ByVal strDealerCode As String) As System.Threading.Tasks.Task(Of EmailReaderService.ws.DealerReturnReceiveOpenSelectedForNewDealerReturn1) Implements EmailReaderService.ws.wsMainSoap.DealerReturnReceiveOpenSelected1Async
+    Public Function DealerReturnReceiveOpenSelected1Async(ByVal DealerReturnID As Integer, ByVal bGetCustomerData As Boolean, ByVal bGetSaleData As Boolean, ByVal strDealerCode As String) As System.Threading.Tasks.Task(Of EmailReaderService.ws.DealerReturnReceiveOpenSelectedForNewDealerReturn1)
         Dim inValue As EmailReaderService.ws.DealerReturnReceiveOpenSelectedForNewDealerReturn = New EmailReaderService.ws.DealerReturnReceiveOpenSelectedForNewDealerReturn()
         inValue.DealerReturnID = DealerReturnID
         inValue.bGetCustomerData = bGetCustomerData

@@ -10,7 +10,7 @@ Partial Public Class wsMainSoapClient
     ''' directly, so it is reachable through a wsMainSoap reference as well as through the
     ''' class.
     ''' </summary>
-    Public Function SaleOrderRetailSaveAndReturnMinimum(ByVal bytChanges() As Byte, ByVal bytInvoiceChanges() As Byte, ByVal bIsLayawaySale As Boolean, ByVal bIsSaleReturn As Boolean, ByVal iLoginSiteID As Integer, ByVal iLoginEmployeeID As Integer, ByVal iWorkstationID As Integer, ByVal bSettleCreditNoteWithOutstandingCredit As Boolean, ByVal iOriginalSaleOrderIDForReturnSale As Integer, ByVal bCalculateStaffCommission As Boolean, ByVal strDealerCode As String, ByVal bPopulateInvoiceDetails As Boolean, ByVal bPopulateInvoicePayments As Boolean) As System.Data.DataSet Implements EmailReaderService.ws.wsMainSoap.SaleOrderRetailSaveAndReturnMinimum
+    Public Function SaleOrderRetailSaveAndReturnMinimum(ByVal bytChanges() As Byte, ByVal bytInvoiceChanges() As Byte, ByVal bIsLayawaySale As Boolean, ByVal bIsSaleReturn As Boolean, ByVal iLoginSiteID As Integer, ByVal iLoginEmployeeID As Integer, ByVal iWorkstationID As Integer, ByVal bSettleCreditNoteWithOutstandingCredit As Boolean, ByVal iOriginalSaleOrderIDForReturnSale As Integer, ByVal bCalculateStaffCommission As Boolean, ByVal strDealerCode As String, ByVal bPopulateInvoiceDetails As Boolean, ByVal bPopulateInvoicePayments As Boolean) As System.Data.DataSet
         ' A fresh request object is built on each call, so no argument values carry over from
         ' one call to the next.
         Dim inValue As EmailReaderService.ws.SaleOrderRetailSaveAndReturnMinimumRequest = New EmailReaderService.ws.SaleOrderRetailSaveAndReturnMinimumRequest()

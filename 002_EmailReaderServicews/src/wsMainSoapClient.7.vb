@@ -8,7 +8,7 @@ Partial Public Class wsMainSoapClient
     ''' wrapper. The task yields the ProductDepartmentList1 response wrapper, not the unwrapped
     ''' result, so callers read the result from the wrapper once the task completes.
     ''' </summary>
-    Public Overloads Function DepartmentListAsync(ByVal DepartmentID As Integer, ByVal ProductTypeID As Integer, ByVal strDealerCode As String) As System.Threading.Tasks.Task(Of EmailReaderService.ws.ProductDepartmentList1)
+    Public Function DepartmentListAsync(ByVal DepartmentID As Integer, ByVal ProductTypeID As Integer, ByVal strDealerCode As String) As System.Threading.Tasks.Task(Of EmailReaderService.ws.ProductDepartmentList1)
         Dim inValue As EmailReaderService.ws.ProductDepartmentList = New EmailReaderService.ws.ProductDepartmentList()
         inValue.DepartmentID = DepartmentID
         inValue.ProductTypeID = ProductTypeID

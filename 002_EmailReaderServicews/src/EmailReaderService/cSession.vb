@@ -57,6 +57,22 @@ Public Class cSession
     Public Shared UseDealerPriceasCost As Boolean
 
     Public Shared CurentProfileStatus As String
+    ''' <summary>
+    ''' The profile that the signed-in controller works on; its log sits in a folder of this name.
+    ''' </summary>
+    Public Shared cProfileName As String = ""
+
+    Public Shared ReadOnly Property BusyMousePointer() As System.Windows.Forms.Cursor
+        Get
+            Return System.Windows.Forms.Cursors.WaitCursor
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property NormalMousePointer() As System.Windows.Forms.Cursor
+        Get
+            Return System.Windows.Forms.Cursors.Default
+        End Get
+    End Property
 
     ''' <summary>
     ''' With the single-shift-per-site setting on, every read asks oWS again. Otherwise it does so
