@@ -182,6 +182,8 @@ Public Class frmProfiles
                 btnActivate.Text = "Activate"
 			End If
 
+		Else
+			dgvProfiles.Rows.Clear()
 		End If
 	End Sub
     ''' <summary>

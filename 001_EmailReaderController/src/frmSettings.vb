@@ -91,8 +91,8 @@ Public Class frmSettings
         'Retrieves Settings from Config File and Binds with form (Retrieves Settings from Registry - Windows) --
         Try
             Dim mSetting As mCommon.ConfigSettings = mCommon.get_Config("Calritro Email Import")
-            dtpStartingTime.Text = mSetting.StartingTime
-            dtpFinishingTime.Text = mSetting.FinishingTime
+            dtpStartingTime.Value = Today.Add(mSetting.StartingTime.TimeOfDay)
+            dtpFinishingTime.Value = Today.Add(mSetting.FinishingTime.TimeOfDay)
             txtInterval.Text = mSetting.Interval
             txtLogFilePath.Text = mSetting.LogPath
             ' SaveTextToFile writes to this folder, which follows the loaded config and not later

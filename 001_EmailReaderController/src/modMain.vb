@@ -66,6 +66,7 @@ Public Module modMain
 
             SetUpTimer()
 
+            mobNotifyIcon.Icon = New Icon(msLastICon) ' Under Mono the tray window takes its clicks on the thread that first gives it an icon.
             mobNotifyIcon.Visible = True
 
             If Not isProcessRunning() Then

@@ -6,7 +6,8 @@
 '                                           NewEmailProcesser, NewEmailProcesserAmazonEmail
 '
 ' Start:  mono CalritroBackend.exe [<port> [<dataFolder>]]
-' It listens on http://127.0.0.1:<port>/calritroservices/ and runs until Ctrl+C or until it is killed.
+' It listens on http://127.0.0.1:<port>/calritroservices/ (also reached as localhost) and runs until
+' Ctrl+C or until it is killed.
 ' Port and DataFolder come from the appSettings of CalritroBackend.exe.config (8088 and "data"); the
 ' two optional arguments override them. A relative data folder is taken from the current folder.
 '
@@ -44,6 +45,8 @@ Public Module modMain
 
         listener = New HttpListener()
         listener.Prefixes.Add(prefix)
+        ' The same loopback address under the name localhost, which the clients' config may use.
+        listener.Prefixes.Add("http://localhost:" & port & "/calritroservices/")
         listener.Start()
         AddHandler Console.CancelKeyPress, Sub(sender, e)
                                                e.Cancel = True

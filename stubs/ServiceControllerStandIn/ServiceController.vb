@@ -32,7 +32,7 @@ Namespace System.ServiceProcess
 
         ' How long after Start the service may take to write a living pid into the lock file before it
         ' counts as having failed to start (Stopped).
-        Private Shared ReadOnly StartTimeout As TimeSpan = TimeSpan.FromSeconds(30)
+        Private Shared ReadOnly StartTimeout As TimeSpan = TimeSpan.FromSeconds(15)
 
         Private ReadOnly msName As String
         Private ReadOnly msLockFile As String
@@ -238,8 +238,8 @@ Namespace System.ServiceProcess
             Return False
         End Function
 
-        ' Sends the signal to the running service and returns its pid. Until the service takes SIGTERM, a signal would end
-        ' it without OnStop, so the service must be fully started.
+        ' Sends the signal to the running service and returns its pid. Until the service takes SIGTERM,
+        ' a signal would end it without OnStop, so the service must be fully started.
         Private Function SendSignal(ByVal sSignal As String) As Integer
             Dim iPid As Integer = ReadPid()
             If Not ProcessLives(iPid) Then
