@@ -10,15 +10,15 @@ Imports Xunit
 ''' </summary>
 <Collection("Registry settings")>
 Public Class AuthoriseTests
-    Implements IClassFixture(Of AuthoriseBackend), IDisposable
+    Implements IClassFixture(Of BackendFixture), IDisposable
 
     Private Const ProfilesKey As String = "Software\VB and VBA Program Settings\calritro\EmailReaderLogin\"
     Private ReadOnly backend As BackendFixture
     Private ReadOnly profile As String = "auth" & Guid.NewGuid().ToString("N").Substring(0, 8)
     Private form As frmAuthorise
 
-    Public Sub New(ByVal fixture As AuthoriseBackend)
-        backend = fixture.Backend
+    Public Sub New(ByVal fixture As BackendFixture)
+        backend = fixture
         form = New frmAuthorise()
         form.Show()
         Application.DoEvents()
@@ -82,17 +82,4 @@ Public Class AuthoriseTests
         Assert.Contains(profile, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("ProfileName").Value)))
     End Sub
 
-End Class
-
-''' <summary>
-''' One back end stand-in (BackendFixture, on a free port) for the tests of AuthoriseTests.
-''' </summary>
-Public Class AuthoriseBackend
-    Implements IDisposable
-
-    Public ReadOnly Backend As New BackendFixture()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Backend.Dispose()
-    End Sub
 End Class

@@ -22,7 +22,7 @@ Public Class BackendFixture
     ''' <summary>
     ''' Port 0 takes a free one; the tests' App.config names 8099.
     ''' </summary>
-    Public Sub New(ByVal port As Integer)
+    Friend Sub New(ByVal port As Integer)
         Dim exe As String = StandInPath()
         Directory.CreateDirectory(DataFolder)
         File.WriteAllLines(Path.Combine(DataFolder, "users.txt"), {"D1,admin," & Password & ",7", "D2,admin," & Password & ",8", "D3,admin," & Password & ",9"})

@@ -1,144 +1,161 @@
+Imports System.Diagnostics
 Imports System.IO
-Imports System.ServiceProcess
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports EmailReaderController
 Imports Microsoft.Win32
 Imports Xunit
 
 ''' <summary>
-''' The ServiceController stand-in (stubs/ServiceControllerStandIn) driving the real service
-''' (EmailReaderServicews.exe, beside the tests) under mono-service: jobs C1's status, C2, C3, C4.
-''' Every test installs the service under a name of its own, so lock files and ImagePath keys do not
-''' meet. The service reads the "Calritro Email Import" settings and the profiles from HKLM, which the
-''' tests write, so run them with MONO_REGISTRY_PATH set to a scratch folder (and MONO_IOMAP=all, for
-''' the service's backslash paths).
+''' The controller's service commands (jobs C1's status, C2, C3, C4) through its own code: modMain's
+''' tray menu, as CreateMenu builds it, and the Settings window's Start Service and Stop Service
+''' buttons, in this process on the test's thread (run under Xvfb). modMain's controller,
+''' New ServiceController("Calritro Email Import"), runs the real EmailReaderServicews.exe (beside the
+''' tests, its ImagePath written under HKLM) under mono-service. Each test lets modMain's timer tick
+''' (mobTimer_Elapsed, which calls GetServiceStatus) until the menu shows the state. The service reads
+''' the settings and the profile from HKLM, so run with MONO_REGISTRY_PATH set to a scratch folder and
+''' MONO_IOMAP=all.
 ''' </summary>
 <Collection("Registry settings")>
 Public Class ServiceControllerTests
     Implements IDisposable
 
-    Private Const ServicesKey As String = "SYSTEM\CurrentControlSet\Services\"
-    Private Const SettingsKey As String = "Software\VB and VBA Program Settings\Calritro Email Import"
-    Private Const ProfilesKey As String = "Software\VB and VBA Program Settings\calritro\EmailReaderLogin\"
+    Private Const ServiceName As String = "Calritro Email Import"
+    Private Const ServiceKey As String = "SYSTEM\CurrentControlSet\Services\" & ServiceName
+    Private Const SettingsKey As String = "Software\VB and VBA Program Settings\" & ServiceName
+    ' Where the stand-in's mono-service keeps the service's pid.
+    Private Shared ReadOnly LockFile As String = Path.Combine(Path.GetTempPath(), ServiceName.Replace(" "c, "_"c) & ".lock")
     Private Shared ReadOnly Patience As TimeSpan = TimeSpan.FromSeconds(30)
+    Private Shared ReadOnly Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Static
 
-    Private ReadOnly serviceName As String = "Calritro Email Import Test " & Guid.NewGuid().ToString("N").Substring(0, 8)
-    ' Profile key names come back lowercased from GetSubKeyNames, and the service builds its paths
-    ' from the ProfileName value, so the name is lowercase.
+    ' Profile key names come back lowercased from GetSubKeyNames, so the name is lowercase.
     Private ReadOnly profile As String = "sctest" & Guid.NewGuid().ToString("N").Substring(0, 8)
-    Private ReadOnly logFolder As String = Path.Combine(Path.GetTempPath(), "calritro-sc-" & Guid.NewGuid().ToString("N"))
-    Private controller As ServiceController
-    Private settingsWereThere As Boolean = True
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        If controller IsNot Nothing Then
-            controller.Refresh()
-            If controller.Status = ServiceControllerStatus.Running Then
-                controller.Stop()
-                WaitFor(ServiceControllerStatus.Stopped)
-            End If
-            controller.Dispose()
-        End If
-        Registry.LocalMachine.DeleteSubKeyTree(ServicesKey & serviceName, False)
-        Registry.LocalMachine.DeleteSubKeyTree(ProfilesKey & profile, False)
-        If Not settingsWereThere Then Registry.LocalMachine.DeleteSubKeyTree(SettingsKey, False)
-        If Directory.Exists(logFolder) Then Directory.Delete(logFolder, True)
-    End Sub
+    Private ReadOnly run As ServiceRun
+    Private ReadOnly settingsWereThere As Boolean
+    Private ReadOnly oldDirectory As String = Environment.CurrentDirectory
+    Private ReadOnly menu As New ContextMenu()
+    Private ReadOnly icon As New NotifyIcon()
+    Private settings As frmSettings
 
     ''' <summary>
-    ''' Installs the service as Windows would name it in the registry (ImagePath), with settings and
-    ''' one active profile whose server refuses connections, so that OnStart logs and carries on.
+    ''' The service installed as Windows names it (ImagePath), settings and one profile whose server
+    ''' refuses connections (OnStart logs and carries on), and modMain's icon, menu and controller as
+    ''' its main sets them up; the program runs from its own folder, where its icons lie.
     ''' </summary>
-    Private Sub Install()
-        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso
-           (String.IsNullOrEmpty(Environment.GetEnvironmentVariable("MONO_REGISTRY_PATH")) OrElse Environment.GetEnvironmentVariable("MONO_IOMAP") <> "all") Then
+    Public Sub New()
+        If String.IsNullOrEmpty(Environment.GetEnvironmentVariable("MONO_REGISTRY_PATH")) OrElse Environment.GetEnvironmentVariable("MONO_IOMAP") <> "all" Then
             Throw New InvalidOperationException("Run these tests with MONO_REGISTRY_PATH set to a scratch folder and MONO_IOMAP=all.")
         End If
+        If ServicePid() <> 0 Then Throw New InvalidOperationException("A service """ & ServiceName & """ already runs (" & LockFile & ").")
         Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "EmailReaderServicews.exe")
-        Assert.True(File.Exists(exe), "The service part's exe is not beside the tests: " & exe)
-        Directory.CreateDirectory(logFolder)
-
-        Using key As RegistryKey = Registry.LocalMachine.CreateSubKey(ServicesKey & serviceName)
+        Using key As RegistryKey = Registry.LocalMachine.CreateSubKey(ServiceKey)
             key.SetValue("ImagePath", exe)
         End Using
         Using key As RegistryKey = Registry.LocalMachine.OpenSubKey(SettingsKey)
             settingsWereThere = key IsNot Nothing
         End Using
-        Using key As RegistryKey = Registry.LocalMachine.CreateSubKey(SettingsKey)
-            key.SetValue("Interval", "60")
-            key.SetValue("LogPath", logFolder)
-            key.SetValue("WriteToLog", "True")
-        End Using
-        Using key As RegistryKey = Registry.LocalMachine.CreateSubKey(ProfilesKey & profile)
-            key.SetValue("ProfileName", profile)
-            key.SetValue("ProfileStatus", "Active")
-            key.SetValue("ServerPath", "http://127.0.0.1:9/calritroservices/wsMain.asmx")
-            key.SetValue("DealerCode", "D1")
-        End Using
-        controller = New ServiceController(serviceName)
+        run = New ServiceRun(60)
+        run.AddProfile(profile, "http://127.0.0.1:9/calritroservices/wsMain.asmx", "D1")
+
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        GetType(modMain).GetField("mobNotifyIcon", Flags).SetValue(Nothing, icon)
+        GetType(modMain).GetProperty("mobContextMenu", Flags).SetValue(Nothing, menu)
+        GetType(modMain).GetMethod("CreateMenu", Flags).Invoke(Nothing, Nothing)
+        GetType(modMain).GetField("mobServiceController", Flags).SetValue(Nothing, New ServiceProcess.ServiceController(ServiceName))
     End Sub
 
-    Private Sub WaitFor(ByVal status As ServiceControllerStatus)
-        Dim deadline As DateTime = DateTime.UtcNow + Patience
-        Do
-            controller.Refresh()
-            If controller.Status = status OrElse DateTime.UtcNow > deadline Then Exit Do
-            Threading.Thread.Sleep(200)
-        Loop
-        Assert.Equal(status, controller.Status)
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If settings IsNot Nothing Then settings.Dispose()
+        ' The service that a test started: SIGTERM, as a stop, and it must end.
+        Dim pid As Integer = ServicePid()
+        If pid <> 0 Then
+            Process.Start("kill", "-TERM " & pid).WaitForExit()
+            Dim watch As Stopwatch = Stopwatch.StartNew()
+            Do While Directory.Exists("/proc/" & pid) AndAlso watch.Elapsed < Patience
+                Threading.Thread.Sleep(200)
+            Loop
+            If Directory.Exists("/proc/" & pid) Then Process.Start("kill", "-KILL " & pid).WaitForExit()
+        End If
+        If File.Exists(LockFile) Then File.Delete(LockFile)
+        GetType(modMain).GetField("mobServiceController", Flags).SetValue(Nothing, Nothing)
+        GetType(modMain).GetField("mobNotifyIcon", Flags).SetValue(Nothing, Nothing)
+        GetType(modMain).GetProperty("mobContextMenu", Flags).SetValue(Nothing, Nothing)
+        icon.Dispose()
+        menu.Dispose()
+        Environment.CurrentDirectory = oldDirectory
+        run.Dispose()
+        Registry.LocalMachine.DeleteSubKeyTree(ServiceKey, False)
+        If Not settingsWereThere Then Registry.LocalMachine.DeleteSubKeyTree(SettingsKey, False)
     End Sub
 
-    Private Function LogText() As String
-        Dim log As String = Path.Combine(logFolder, profile, "CalritroEmailImportLog.txt")
-        Return If(File.Exists(log), File.ReadAllText(log), "")
+    ''' <summary>
+    ''' The pid in the service's lock file while that process lives, else 0.
+    ''' </summary>
+    Private Shared Function ServicePid() As Integer
+        Dim pid As Integer
+        If File.Exists(LockFile) AndAlso Integer.TryParse(File.ReadAllText(LockFile).Trim(), pid) AndAlso Directory.Exists("/proc/" & pid) Then Return pid
+        Return 0
     End Function
 
-    Private ReadOnly Property LockFile As String
-        Get
-            Return Path.Combine(Path.GetTempPath(), serviceName.Replace(" "c, "_"c) & ".lock")
-        End Get
-    End Property
+    ''' <summary>
+    ''' Runs the command (a menu click or a button), answering OK to its message boxes; their texts.
+    ''' </summary>
+    Private Shared Function Command(ByVal act As Action) As List(Of String)
+        Return Answering(act, Sub(box) box.DialogResult = DialogResult.OK)
+    End Function
+
+    ''' <summary>
+    ''' Lets modMain's one-second timer tick until the menu's item (0 Stop, 3 Start) is enabled, then
+    ''' returns which of Stop, Pause, Continue, Start are enabled and which of Pause, Continue show.
+    ''' </summary>
+    Private Function TickUntilEnabled(ByVal item As Integer) As String
+        Dim watch As Stopwatch = Stopwatch.StartNew()
+        Do
+            modMain.mobTimer_Elapsed(Nothing, Nothing)
+            If menu.MenuItems(item).Enabled OrElse watch.Elapsed > Patience Then Exit Do
+            Threading.Thread.Sleep(250)
+        Loop
+        Dim items As IEnumerable(Of MenuItem) = menu.MenuItems.Cast(Of MenuItem)().Take(4)
+        Return "enabled: " & String.Join(" ", items.Where(Function(m) m.Enabled).Select(Function(m) m.Text)) &
+               "; shown: " & String.Join(" ", items.Skip(1).Take(2).Where(Function(m) m.Visible).Select(Function(m) m.Text))
+    End Function
+
+    Private Function OpenSettings() As frmSettings
+        settings = New frmSettings()
+        Command(Sub() settings.Show())
+        Return settings
+    End Function
 
     <Fact>
-    Public Sub Start_RunsTheService_AndStatusBecomesRunning()
-        Install()
-        Assert.Equal(ServiceControllerStatus.Stopped, controller.Status)
+    Public Sub C2_C4_StartInTheTrayMenu_StartsTheService_AndTheMenuTurnsToRunning_WithPauseAndContinueHidden()
+        Assert.Equal({"Service started successfully."}, Command(Sub() menu.MenuItems(3).PerformClick()))
 
-        controller.Start()
-
-        WaitFor(ServiceControllerStatus.Running)
-        Assert.True(controller.CanStop)
-        Dim pid As Integer = Integer.Parse(File.ReadAllText(LockFile).Trim())
-        Assert.True(Directory.Exists("/proc/" & pid), "The lock file's pid " & pid & " does not live.")
-        Assert.Contains("Email Import Service Started", LogText())
+        run.WaitForLog(profile, "Email Import Service Started", 30)
+        Assert.Equal("enabled: Stop Pause; shown: ", TickUntilEnabled(0))
     End Sub
 
     <Fact>
-    Public Sub Stop_StopsTheService_AndStatusBecomesStopped()
-        Install()
-        controller.Start()
-        WaitFor(ServiceControllerStatus.Running)
+    Public Sub C3_StopInTheTrayMenu_StopsTheService_AndTheMenuGoesBackToStopped()
+        Command(Sub() menu.MenuItems(3).PerformClick())
+        TickUntilEnabled(0)
 
-        controller.Stop()
+        Assert.Equal({"Service stopped successfully."}, Command(Sub() menu.MenuItems(0).PerformClick()))
 
-        WaitFor(ServiceControllerStatus.Stopped)
-        Assert.False(controller.CanStop)
-        Assert.Contains("Email Import Service Stopped", LogText())
+        run.WaitForLog(profile, "Email Import Service Stopped", 30)
+        Assert.Equal("enabled: Start; shown: ", TickUntilEnabled(3))
     End Sub
 
     <Fact>
-    Public Sub Start_WithoutImagePath_Throws()
-        controller = New ServiceController(serviceName)
+    Public Sub C2_C3_StartAndStopServiceInTheSettingsWindow_StartAndStopTheService_AndTheMenuFollows()
+        OpenSettings()
 
-        Assert.Throws(Of InvalidOperationException)(Sub() controller.Start())
-        controller.Refresh()
-        Assert.Equal(ServiceControllerStatus.Stopped, controller.Status)
-    End Sub
+        Assert.Equal({"Service started successfully."}, Command(Sub() FormDriver.Member(Of Button)(settings, "btnRestartService").PerformClick()))
+        run.WaitForLog(profile, "Email Import Service Started", 30)
+        Assert.Equal("enabled: Stop Pause; shown: ", TickUntilEnabled(0))
 
-    <Fact>
-    Public Sub CanPauseAndContinue_IsFalse_AsTheServiceAcceptsNeither()
-        controller = New ServiceController(serviceName)
-
-        Assert.False(controller.CanPauseAndContinue)
-        Assert.Throws(Of InvalidOperationException)(Sub() controller.Pause())
+        Assert.Equal({"Service stopped successfully."}, Command(Sub() FormDriver.Member(Of Button)(settings, "btnVerifyService").PerformClick()))
+        run.WaitForLog(profile, "Email Import Service Stopped", 30)
+        Assert.Equal("enabled: Start; shown: ", TickUntilEnabled(3))
     End Sub
 
 End Class
