@@ -106,7 +106,7 @@ Public Class ServiceControllerTests
 
     ''' <summary>
     ''' Lets modMain's one-second timer tick until the menu's item (0 Stop, 3 Start) is enabled, then
-    ''' returns which of Stop, Pause, Continue, Start are enabled and which of Pause, Continue show.
+    ''' returns the service items that show (of Stop, Pause, Continue, Start), each with + if enabled.
     ''' </summary>
     Private Function TickUntilEnabled(ByVal item As Integer) As String
         Dim watch As Stopwatch = Stopwatch.StartNew()
@@ -115,9 +115,7 @@ Public Class ServiceControllerTests
             If menu.MenuItems(item).Enabled OrElse watch.Elapsed > Patience Then Exit Do
             Threading.Thread.Sleep(250)
         Loop
-        Dim items As IEnumerable(Of MenuItem) = menu.MenuItems.Cast(Of MenuItem)().Take(4)
-        Return "enabled: " & String.Join(" ", items.Where(Function(m) m.Enabled).Select(Function(m) m.Text)) &
-               "; shown: " & String.Join(" ", items.Skip(1).Take(2).Where(Function(m) m.Visible).Select(Function(m) m.Text))
+        Return String.Join(" ", menu.MenuItems.Cast(Of MenuItem)().Take(4).Where(Function(m) m.Visible).Select(Function(m) m.Text & If(m.Enabled, "+", "-")))
     End Function
 
     Private Function OpenSettings() As frmSettings
@@ -131,7 +129,7 @@ Public Class ServiceControllerTests
         Assert.Equal({"Service started successfully."}, Command(Sub() menu.MenuItems(3).PerformClick()))
 
         run.WaitForLog(profile, "Email Import Service Started", 30)
-        Assert.Equal("enabled: Stop Pause; shown: ", TickUntilEnabled(0))
+        Assert.Equal("Stop+ Start-", TickUntilEnabled(0))
     End Sub
 
     <Fact>
@@ -142,7 +140,7 @@ Public Class ServiceControllerTests
         Assert.Equal({"Service stopped successfully."}, Command(Sub() menu.MenuItems(0).PerformClick()))
 
         run.WaitForLog(profile, "Email Import Service Stopped", 30)
-        Assert.Equal("enabled: Start; shown: ", TickUntilEnabled(3))
+        Assert.Equal("Stop- Start+", TickUntilEnabled(3))
     End Sub
 
     <Fact>
@@ -151,11 +149,11 @@ Public Class ServiceControllerTests
 
         Assert.Equal({"Service started successfully."}, Command(Sub() FormDriver.Member(Of Button)(settings, "btnRestartService").PerformClick()))
         run.WaitForLog(profile, "Email Import Service Started", 30)
-        Assert.Equal("enabled: Stop Pause; shown: ", TickUntilEnabled(0))
+        Assert.Equal("Stop+ Start-", TickUntilEnabled(0))
 
         Assert.Equal({"Service stopped successfully."}, Command(Sub() FormDriver.Member(Of Button)(settings, "btnVerifyService").PerformClick()))
         run.WaitForLog(profile, "Email Import Service Stopped", 30)
-        Assert.Equal("enabled: Start; shown: ", TickUntilEnabled(3))
+        Assert.Equal("Stop- Start+", TickUntilEnabled(3))
     End Sub
 
 End Class
