@@ -13,7 +13,7 @@ Imports Xunit
 ''' The tray controller's Profile Settings (frmProfiles, the real form in this process): jobs C5, C6
 ''' and C7. Each test writes two profiles of its own under HKLM, so run the tests with
 ''' MONO_REGISTRY_PATH set to a scratch folder, under Xvfb (xvfb-run). The confirmations that the form
-''' asks are answered Yes from a timer on the form's thread, which runs inside the message box's loop.
+''' asks are answered Yes through FormDriver.
 ''' </summary>
 <Collection("Registry settings")>
 Public Class ProfileSettingsTests
@@ -76,25 +76,6 @@ Public Class ProfileSettingsTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>
-    ''' Clicks the button, answers Yes to every message box it shows, and returns their captions.
-    ''' </summary>
-    Private Function ClickAnsweringYes(ByVal button As String) As List(Of String)
-        Dim captions As New List(Of String)
-        Using answer As New System.Windows.Forms.Timer() With {.Interval = 100}
-            AddHandler answer.Tick, Sub()
-                                        For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
-                                            captions.Add(box.Text)
-                                            box.DialogResult = DialogResult.Yes
-                                        Next
-                                    End Sub
-            answer.Start()
-            Find(Of Button)(button).PerformClick()
-        End Using
-        Application.DoEvents()
-        Return captions
-    End Function
-
     <Fact>
     Public Sub C5_ProfileSettings_ListsTheProfiles_AndTheSelectedRowFillsThePanel()
         OpenProfiles()
@@ -113,13 +94,13 @@ Public Class ProfileSettingsTests
         OpenProfiles()
 
         SelectRow(first)
-        Assert.Equal({"Confirmation", "Confirmation"}, ClickAnsweringYes("btnActivate"))
+        Assert.Equal({"Do you want to deactivate this profile?", "Profile deactivated successfully, Please restart the service to apply changes"}, FormDriver.ClickAnsweringYes(Find(Of Button)("btnActivate")))
         Assert.Equal("Inactive", StoredStatus(first))
         Assert.Equal("Inactive", CStr(Row(first).Cells("RunningStatus").Value))
 
         SelectRow(first)
         Assert.Equal("Activate", Find(Of Button)("btnActivate").Text)
-        Assert.Equal({"Confirmation", "Confirmation"}, ClickAnsweringYes("btnActivate"))
+        Assert.Equal({"Do you want to activate this profile?", "Profile activated successfully, Please restart the service to apply changes"}, FormDriver.ClickAnsweringYes(Find(Of Button)("btnActivate")))
         Assert.Equal("Active", StoredStatus(first))
         Assert.Equal("Active", CStr(Row(first).Cells("RunningStatus").Value))
     End Sub
@@ -129,7 +110,7 @@ Public Class ProfileSettingsTests
         OpenProfiles()
 
         SelectRow(second)
-        Assert.Equal({"Confirmation", "Confirmation"}, ClickAnsweringYes("btnDelete"))
+        Assert.Equal({"Do you want to delete this profile?", "Profile deleted successfully, Please restart the service to apply changes"}, FormDriver.ClickAnsweringYes(Find(Of Button)("btnDelete")))
         Assert.Null(Registry.LocalMachine.OpenSubKey(ProfilesKey & second))
         Assert.Null(Row(second))
         Assert.NotNull(Row(first))

@@ -66,16 +66,8 @@ Public Class ServiceControllerTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If settings IsNot Nothing Then settings.Dispose()
-        ' The service that a test started: SIGTERM, as a stop, and it must end.
-        Dim pid As Integer = ServicePid()
-        If pid <> 0 Then
-            Process.Start("kill", "-TERM " & pid).WaitForExit()
-            Dim watch As Stopwatch = Stopwatch.StartNew()
-            Do While Directory.Exists("/proc/" & pid) AndAlso watch.Elapsed < Patience
-                Threading.Thread.Sleep(200)
-            Loop
-            If Directory.Exists("/proc/" & pid) Then Process.Start("kill", "-KILL " & pid).WaitForExit()
-        End If
+        ' The service that a test started: SIGTERM, as a stop.
+        ServiceRun.StopByLockFile(LockFile)
         If File.Exists(LockFile) Then File.Delete(LockFile)
         GetType(modMain).GetField("mobServiceController", Flags).SetValue(Nothing, Nothing)
         GetType(modMain).GetField("mobNotifyIcon", Flags).SetValue(Nothing, Nothing)

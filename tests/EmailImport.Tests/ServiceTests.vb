@@ -52,12 +52,17 @@ Public Class ServiceRun
         Process.Start(info).WaitForExit()
     End Sub
 
+    Public Sub [Stop]()
+        StopByLockFile(lockFile)
+    End Sub
+
     ''' <summary>
     ''' SIGTERM to the lock file's pid, as mono-service takes a stop; waits for the process to end.
     ''' </summary>
-    Public Sub [Stop]()
+    Public Shared Sub StopByLockFile(ByVal lockFile As String)
         If Not File.Exists(lockFile) Then Return
-        Dim pid As Integer = Integer.Parse(File.ReadAllText(lockFile).Trim())
+        Dim pid As Integer
+        If Not Integer.TryParse(File.ReadAllText(lockFile).Trim(), pid) Then Return
         Process.Start("kill", "-TERM " & pid).WaitForExit()
         Dim deadline As DateTime = DateTime.UtcNow.AddSeconds(20)
         Do While Directory.Exists("/proc/" & pid) AndAlso DateTime.UtcNow < deadline
