@@ -50,10 +50,10 @@ Public Class frmBase
     Protected Overrides Sub WndProc(ByRef m As Message)
         Dim handled As Boolean = False
 
-        ' &H84 is WM_NCHITTEST and &H200 is WM_MOUSEMOVE; answering with a hit-test code lets
+        ' &H84 is WM_NCHITTEST; answering with a hit-test code lets
         ' Windows resize this borderless form from a 10-pixel band along each edge.
-        If m.Msg = &H84 OrElse m.Msg = &H200 Then
-            Dim hitPoint As Point = Me.PointToClient(New Point(m.LParam.ToInt32()))
+        If m.Msg = &H84 Then
+            Dim hitPoint As Point = Me.PointToClient(New Point(BitConverter.ToInt32(BitConverter.GetBytes(m.LParam.ToInt64()), 0)))
             Dim clientSize As Size = Me.Size
 
             ' Keys are the Win32 hit-test codes for each edge and corner; the rectangles do not
