@@ -74,8 +74,10 @@ Public Class frmProfiles
                         ' not by the subkey name read during loading. This reaches the listed
                         ' profile only when the two match. CreateSubKey opens the key for writing
                         ' and creates it if it is missing.
-                        regKey = Registry.LocalMachine.CreateSubKey("Software\VB and VBA Program Settings\calritro\EmailReaderLogin\" & dgvProfiles.Rows(dgvProfiles.CurrentCell.RowIndex).Cells("ProfileName").FormattedValue.ToString.Trim)
+                        Dim sKeyPath As String = "Software\VB and VBA Program Settings\calritro\EmailReaderLogin\" & dgvProfiles.Rows(dgvProfiles.CurrentCell.RowIndex).Cells("ProfileName").FormattedValue.ToString.Trim
+                        regKey = getLocalMachinePlatformWise(sKeyPath).CreateSubKey(sKeyPath)
                         regKey.SetValue("ProfileStatus", "Inactive")
+                        regKey.Close()
                         ' The session's cached status is updated only when the changed profile is
                         ' the one the session is using.
                         If dgvProfiles.Rows(dgvProfiles.CurrentCell.RowIndex).Cells("ProfileName").FormattedValue.ToString.Trim = cSession.cProfileName Then
@@ -88,8 +90,10 @@ Public Class frmProfiles
                     End If
                 ElseIf dgvProfiles.Rows(dgvProfiles.CurrentCell.RowIndex).Cells("RunningStatus").FormattedValue.ToString = "Inactive" Then
                     If MessageBox.Show("Do you want to activate this profile?", "Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
-                        regKey = Registry.LocalMachine.CreateSubKey("Software\VB and VBA Program Settings\calritro\EmailReaderLogin\" & dgvProfiles.Rows(dgvProfiles.CurrentCell.RowIndex).Cells("ProfileName").FormattedValue.ToString.Trim)
+                        Dim sKeyPath As String = "Software\VB and VBA Program Settings\calritro\EmailReaderLogin\" & dgvProfiles.Rows(dgvProfiles.CurrentCell.RowIndex).Cells("ProfileName").FormattedValue.ToString.Trim
+                        regKey = getLocalMachinePlatformWise(sKeyPath).CreateSubKey(sKeyPath)
                         regKey.SetValue("ProfileStatus", "Active")
+                        regKey.Close()
                         If dgvProfiles.Rows(dgvProfiles.CurrentCell.RowIndex).Cells("ProfileName").FormattedValue.ToString.Trim = cSession.cProfileName Then
                             cSession.CurentProfileStatus = "Active"
                         End If
@@ -111,7 +115,8 @@ Public Class frmProfiles
                     ' With throwOnMissing set to True, a missing subkey raises an error, which the
                     ' handler below shows. A subkey that still has child keys also fails to
                     ' delete.
-                    Registry.LocalMachine.DeleteSubKey("Software\VB and VBA Program Settings\calritro\EmailReaderLogin\" & dgvProfiles.Rows(dgvProfiles.CurrentCell.RowIndex).Cells("ProfileName").FormattedValue.ToString.Trim, True)
+                    Dim sKeyPath As String = "Software\VB and VBA Program Settings\calritro\EmailReaderLogin\" & dgvProfiles.Rows(dgvProfiles.CurrentCell.RowIndex).Cells("ProfileName").FormattedValue.ToString.Trim
+                    getLocalMachinePlatformWise(sKeyPath).DeleteSubKey(sKeyPath, True)
                     MessageBox.Show("Profile deleted successfully, Please restart the service to apply changes", "Confirmation")
                     LoadProfiles()
                 End If
@@ -127,12 +132,13 @@ Public Class frmProfiles
 
 		Dim ProfilesList As Generic.List(Of ProfilesList) = New Generic.List(Of ProfilesList)()
 
-		If Not regKey Is Nothing AndAlso regKey.SubKeyCount > 0 Then
+		If Not regKey Is Nothing Then
 			If Not regKey Is Nothing AndAlso regKey.SubKeyCount > 0 Then
                 sProfileName = regKey.GetSubKeyNames
             Else
-                sProfileName = New String() {""}
+                sProfileName = New String() {}
 			End If
+			regKey.Close()
 
 			For Each item As String In sProfileName
                 Dim RegKey1 As RegistryKey = getRegistryKeyPlatformWise(System.Convert.ToString("Software\VB and VBA Program Settings\calritro\EmailReaderLogin\") & item)
@@ -146,6 +152,7 @@ Public Class frmProfiles
 					  .RunningStatus = DirectCast(RegKey1.GetValue("ProfileStatus", "Active"), String),
 					  .LastRunTime = System.Convert.ToDateTime(DirectCast(RegKey1.GetValue("LastRunTime", "01/01/1990"), String))
 				 })
+				RegKey1.Close()
 			Next
 
 			' Clears the grid before refilling it, so deleted profiles disappear. Because
@@ -182,8 +189,6 @@ Public Class frmProfiles
                 btnActivate.Text = "Activate"
 			End If
 
-		Else
-			dgvProfiles.Rows.Clear()
 		End If
 	End Sub
     ''' <summary>
@@ -210,6 +215,20 @@ Public Class frmProfiles
         Catch ex As Exception
             Throw ex
         End Try
+    End Function
+
+    ''' <summary>
+    ''' Returns the HKLM base key of the view that getRegistryKeyPlatformWise would read keyValue from.
+    ''' </summary>
+    Private Function getLocalMachinePlatformWise(ByVal keyValue As String) As RegistryKey
+        If Environment.Is64BitOperatingSystem AndAlso Not Environment.Is64BitProcess Then
+            Dim localKey64 As RegistryKey = RegistryKey.OpenBaseKey(RegistryHive.LocalMachine, RegistryView.Registry64)
+            Using probe As RegistryKey = localKey64.OpenSubKey(keyValue)
+                If probe IsNot Nothing Then Return localKey64
+            End Using
+            Return RegistryKey.OpenBaseKey(RegistryHive.LocalMachine, RegistryView.Registry32)
+        End If
+        Return Registry.LocalMachine
     End Function
 
     ''' <summary>
