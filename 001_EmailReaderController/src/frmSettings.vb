@@ -5,6 +5,7 @@ Public Class frmSettings
     Dim strLogFilePath As String = "C:\"
     Dim miTimeOut As Integer
     Dim sImpotedRef As String
+    Dim mbSaveFailed As Boolean
 
     Private Sub btnViewLog_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnViewLog.Click
         Dim sr As System.IO.StreamReader = Nothing
@@ -106,6 +107,7 @@ Public Class frmSettings
 
     Private Sub SaveSettings()
         ' Save the Setting to the Config File --
+        mbSaveFailed = False
         Try
             Dim mSetting As mCommon.ConfigSettings
             ' TimeValue keeps only the time of day, so the picker's date part is not stored.
@@ -124,6 +126,7 @@ Public Class frmSettings
             ' Save the Setting to the Config File --
             mCommon.set_Config("Calritro Email Import", mSetting)
         Catch ex As Exception
+            mbSaveFailed = True
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Calritro Email Import")
         End Try
     End Sub
@@ -133,7 +136,7 @@ Public Class frmSettings
         Me.Cursor = cSession.BusyMousePointer
         SaveSettings()
         Me.Cursor = cSession.NormalMousePointer
-        MsgBox("Settings Saved", MsgBoxStyle.Information, "Calritro Email Import")
+        If Not mbSaveFailed Then MsgBox("Settings Saved", MsgBoxStyle.Information, "Calritro Email Import")
     End Sub
 
     ''' <summary>
