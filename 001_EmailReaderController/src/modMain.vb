@@ -46,7 +46,7 @@ Public Module modMain
                 If oArgs(1) = 1 Then
                     Dim oAuthorise As New frmAuthorise
                     oAuthorise.StartPosition = FormStartPosition.CenterScreen
-                    frmAuthorise.Show()
+                    oAuthorise.Show()
                     mbDerect = True
                     ' With no form passed, this message loop runs until Application.Exit. Exit Sub
                     ' means no tray icon or timer is created in this mode.
@@ -96,11 +96,15 @@ Public Module modMain
     Private Sub SetUpTimer()
 
         Try
-            ' Elapsed is raised on a thread-pool thread because no SynchronizingObject is set, so
-            ' GetServiceStatus runs off the UI thread. System.Timers.Timer swallows exceptions
-            ' thrown from Elapsed, so a failing tick does not stop later ticks.
+            ' Elapsed is marshalled through a hidden control created on this thread, so
+            ' GetServiceStatus runs on the thread that owns the menu and icon. mobTimer_Elapsed
+            ' drops a failing tick's exception, so it reaches no error dialog and later ticks go on.
             mobTimer = New System.Timers.Timer()
+            Dim oSync As New Control
+            oSync.Visible = False
+            Dim hSync As IntPtr = oSync.Handle
             With mobTimer
+                .SynchronizingObject = oSync
                 .AutoReset = True
                 .Interval = 1000
                 .Start()
@@ -158,7 +162,7 @@ Public Module modMain
                         ' Each one-second tick shows the current frame, then advances 1 to 2 to 3
                         ' to 1. The file names are relative, so they resolve against the current
                         ' directory.
-                        mobNotifyIcon.Icon = New Icon(msDownloading)
+                        SetTrayIcon(msDownloading)
                         If msDownloading.Equals("Downloading1.ico") Then
                             msDownloading = "Downloading2.ico"
                         ElseIf msDownloading.Equals("Downloading2.ico") Then
@@ -194,7 +198,7 @@ Public Module modMain
 
             Select Case mobServiceController.Status
                 Case ServiceControllerStatus.Paused
-                    mobNotifyIcon.Icon = New Icon("Paused1.ico")
+                    SetTrayIcon("Paused1.ico")
 
                     mobContextMenu.MenuItems(0).Enabled = False
                     mobContextMenu.MenuItems(1).Enabled = False
@@ -202,7 +206,7 @@ Public Module modMain
                     mobContextMenu.MenuItems(3).Enabled = False
 
                 Case ServiceControllerStatus.Running
-                    mobNotifyIcon.Icon = New Icon("Running.ico")
+                    SetTrayIcon("Running.ico")
 
                     mobContextMenu.MenuItems(0).Enabled = True
                     mobContextMenu.MenuItems(1).Enabled = True
@@ -210,7 +214,7 @@ Public Module modMain
                     mobContextMenu.MenuItems(3).Enabled = False
 
                 Case ServiceControllerStatus.Stopped
-                    mobNotifyIcon.Icon = New Icon("Stopped.ico")
+                    SetTrayIcon("Stopped.ico")
                     mobContextMenu.MenuItems(0).Enabled = False
                     mobContextMenu.MenuItems(1).Enabled = False
                     mobContextMenu.MenuItems(2).Enabled = False
@@ -218,7 +222,7 @@ Public Module modMain
 
                 Case ServiceControllerStatus.ContinuePending, ServiceControllerStatus.StartPending, ServiceControllerStatus.StopPending, ServiceControllerStatus.PausePending
 
-                    mobNotifyIcon.Icon = New Icon(msLastICon)
+                    SetTrayIcon(msLastICon)
                     mobContextMenu.MenuItems(0).Enabled = False
                     mobContextMenu.MenuItems(1).Enabled = False
                     mobContextMenu.MenuItems(2).Enabled = False
@@ -238,11 +242,20 @@ Public Module modMain
             If Not mobServiceController.CanPauseAndContinue Then
                 mobContextMenu.MenuItems(1).Visible = False
                 mobContextMenu.MenuItems(2).Visible = False
+            Else
+                mobContextMenu.MenuItems(1).Visible = True
+                mobContextMenu.MenuItems(2).Visible = True
             End If
         Catch ex As Exception
             Throw ex
         End Try
 
+    End Sub
+
+    Private Sub SetTrayIcon(ByVal sFile As String)
+        Dim oOld As Icon = mobNotifyIcon.Icon
+        mobNotifyIcon.Icon = New Icon(sFile)
+        If oOld IsNot Nothing Then oOld.Dispose()
     End Sub
 
     Private Sub StopService(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -312,7 +325,7 @@ Public Module modMain
         Try
             Dim oAuthorise As New frmAuthorise
             oAuthorise.StartPosition = FormStartPosition.CenterScreen
-            frmAuthorise.Show()
+            oAuthorise.Show()
         Catch ex As Exception
             Throw ex
         End Try
@@ -373,7 +386,6 @@ Public Module modMain
         Try
             GetServiceStatus()
         Catch ex As Exception
-            Throw ex
         End Try
 
     End Sub
@@ -426,6 +438,7 @@ Public Module modMain
             If ErrInfo = "" And sReturnString = "" Then
                 ErrInfo = "No value found for requested registry key"
             End If
+            If objRegistryKey IsNot Nothing Then objRegistryKey.Close()
         End Try
         Return sReturnString
     End Function
@@ -470,6 +483,8 @@ Public Module modMain
             BoolReturnValue = True
         Catch ex As Exception
             BoolReturnValue = False
+        Finally
+            If oSubKey IsNot Nothing Then oSubKey.Close()
         End Try
 
         Return BoolReturnValue
