@@ -158,7 +158,7 @@ Namespace ws
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="Get Reference Data", WrapperNamespace:="http://tempuri.org/calritroservices/wsMain", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetReferenceData", WrapperNamespace:="http://tempuri.org/calritroservices/wsMain", IsWrapped:=true)>  _
     Public Class GetReferenceData
         
         ''' <summary>
@@ -185,7 +185,7 @@ Namespace ws
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="Get Reference DataResponse", WrapperNamespace:="http://tempuri.org/calritroservices/wsMain", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetReferenceDataResponse", WrapperNamespace:="http://tempuri.org/calritroservices/wsMain", IsWrapped:=true)>  _
     Public Class GetReferenceData1
         
         ''' <summary>
@@ -194,7 +194,7 @@ Namespace ws
         ''' editing the string changes which element is read.
         ''' </summary>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/calritroservices/wsMain", Order:=0),  _
-         System.Xml.Serialization.XmlElementAttribute("Get Reference DataResult")>  _
+         System.Xml.Serialization.XmlElementAttribute("GetReferenceDataResult")>  _
         Public GetReferenceDataResult As System.Data.DataSet
         
         Public Sub New()
