@@ -1,4 +1,5 @@
 Imports EmailReaderService.ws
+Imports System.ServiceModel
 Namespace Global.EmailReaderService.Calritro.APP.Services
     ''' <summary>
     ''' Credentials and base URL are fixed at construction. Each call builds a new ServiceUtility
@@ -29,7 +30,12 @@ Namespace Global.EmailReaderService.Calritro.APP.Services
 
             ' The employee ID and the authentication object from this call's ServiceUtility are
             ' passed together.
-            Return apiService.ExternalUtilityService.NewEmailProcesser(empID, apiService.ExternalUtilityServiceAuthentication)
+            Dim svc = apiService.ExternalUtilityService
+            Try
+                Return svc.NewEmailProcesser(empID, apiService.ExternalUtilityServiceAuthentication)
+            Finally
+                CloseClient(svc)
+            End Try
 
         End Function
 
@@ -39,8 +45,21 @@ Namespace Global.EmailReaderService.Calritro.APP.Services
             Dim objWsExternalUtility As New EmailReaderService.wcfExternalUtility.ExternalUtilityServiceClient()
 
             ' The marketplace run takes no employee ID, only the authentication object.
-            Return apiService.ExternalUtilityService.NewEmailProcesserAmazonEmail(apiService.ExternalUtilityServiceAuthentication)
+            Dim svc = apiService.ExternalUtilityService
+            Try
+                Return svc.NewEmailProcesserAmazonEmail(apiService.ExternalUtilityServiceAuthentication)
+            Finally
+                CloseClient(svc)
+            End Try
         End Function
+
+        Private Shared Sub CloseClient(ByVal comm As ICommunicationObject)
+            Try
+                If comm.State = CommunicationState.Faulted Then comm.Abort() Else comm.Close()
+            Catch
+                comm.Abort()
+            End Try
+        End Sub
 
     End Class
 End Namespace
