@@ -130,7 +130,7 @@ Public Class cSession
             ' Value is converted to Decimal, so "150.00" gives 150.00.
             If Not SystemSettings Is Nothing AndAlso SystemSettings.Tables("tblSystemSetting").Select("SystemSettingID=26").Length > 0 Then
                 Dim oDrSystemSetting As DataRow = SystemSettings.Tables("tblSystemSetting").Select("SystemSettingID=26")(0)
-                fTillFloatAmount = IIf(IsDBNull(oDrSystemSetting("Value")), 0, CDec(oDrSystemSetting("Value")))
+                fTillFloatAmount = If(IsDBNull(oDrSystemSetting("Value")), 0D, CDec(oDrSystemSetting("Value")))
             End If
             Return fTillFloatAmount
         End Get
