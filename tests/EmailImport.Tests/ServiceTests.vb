@@ -46,11 +46,20 @@ Public Class ServiceRun
         profiles.Add(name)
     End Sub
 
-    Public Sub Start()
+    ''' <summary>
+    ''' Starts the service; a locale (LC_ALL) gives it that culture's clock.
+    ''' </summary>
+    Public Sub Start(Optional ByVal locale As String = Nothing)
         Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "EmailReaderServicews.exe")
         Dim info As New ProcessStartInfo("mono-service", "-l:" & lockFile & " -d:" & Path.GetDirectoryName(exe) & " " & exe) With {.UseShellExecute = False}
+        If locale IsNot Nothing Then info.EnvironmentVariables("LC_ALL") = locale
         Process.Start(info).WaitForExit()
     End Sub
+
+    Public Function IsRunning() As Boolean
+        Dim pid As Integer
+        Return File.Exists(lockFile) AndAlso Integer.TryParse(File.ReadAllText(lockFile).Trim(), pid) AndAlso Directory.Exists("/proc/" & pid)
+    End Function
 
     Public Sub [Stop]()
         StopByLockFile(lockFile)
@@ -113,7 +122,8 @@ Public Class ServiceRun
 End Class
 
 ''' <summary>
-''' Jobs S1 and S3: the service's start and stop, with the start's checks of each profile.
+''' Jobs S1 and S3: the service's start and stop, with the start's checks of each profile; and the
+''' daily window that makes a run of job S2 a scheduled one.
 ''' </summary>
 <Collection("Registry settings")>
 Public Class ServiceStartStopTests
@@ -140,6 +150,52 @@ Public Class ServiceStartStopTests
 
             Dim log As String = run.WaitForLog("s1nodealer", "Dealer code not found in registry", 30)
             Assert.DoesNotContain("Email Import Service Started", log)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Start_BeforeAnyProfileIsSaved_KeepsRunning()
+        Registry.LocalMachine.DeleteSubKeyTree(ServiceRun.ProfilesKey.TrimEnd("\"c), False)
+        Using run As New ServiceRun(60)
+            run.Start()
+            Threading.Thread.Sleep(3000)
+            Assert.True(run.IsRunning(), "The service ended at its start.")
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' On a 12-hour clock ("h:mm tt") the times of day must be compared as times: the window is
+    ''' picked so that it holds the next minutes, while its ends, compared as text, would not.
+    ''' </summary>
+    <Fact>
+    Public Sub Run_InsideTheDailyWindow_IsTheScheduledRun_OnA12HourClock()
+        Dim clock As New Globalization.CultureInfo("en-US")
+        Dim shown As Func(Of DateTime, String) = Function(time) time.ToString("h:mm tt", clock)
+        Dim window As DateTime() = Nothing
+        Do While window Is Nothing
+            Dim minute As DateTime = Today.AddMinutes(Math.Floor(Now.TimeOfDay.TotalMinutes))
+            Dim soon As String() = {shown(minute), shown(minute.AddMinutes(1)), shown(minute.AddMinutes(2))}
+            For away As Integer = 3 To 1439
+                Dim before As DateTime = minute.AddMinutes(-away), after As DateTime = minute.AddMinutes(away)
+                If minute.AddMinutes(2).Date <> Today Then Exit For
+                If before.Date = Today AndAlso soon.All(Function(text) String.CompareOrdinal(shown(before), text) > 0) Then window = {before, Today.AddMinutes(1439)}
+                If after.Date = Today AndAlso soon.All(Function(text) String.CompareOrdinal(shown(after), text) < 0) Then window = {Today, after}
+                If window IsNot Nothing Then Exit For
+            Next
+            If window Is Nothing Then Threading.Thread.Sleep(60000)
+        Loop
+
+        Using run As New ServiceRun(0.05)
+            Dim config As mCommon.ConfigSettings = mCommon.get_Config("Calritro Email Import")
+            config.StartingTime = window(0)
+            config.FinishingTime = window(1)
+            mCommon.set_Config("Calritro Email Import", config)
+            run.AddProfile("s2window", "http://127.0.0.1:9/calritroservices/wsMain.asmx", "D1")
+            run.Start("en_US.UTF-8")
+
+            Dim log As String = run.WaitForLog("s2window", " run : ", 100)
+            Assert.Contains("Schedule run : ", log)
+            Assert.DoesNotContain("Imediate run : ", log)
         End Using
     End Sub
 End Class

@@ -219,8 +219,8 @@ Public Class svrEmailReaderWinService
                     mStartingTime = mCommon.get_Config("Calritro Email Import").StartingTime
                     mFinishingTime = mCommon.get_Config("Calritro Email Import").FinishingTime
                     mInterval = mCommon.get_Config("Calritro Email Import").Interval
-                    ' This keeps today's date with the time cut to whole minutes. For example,
-                    ' 14:37:52 becomes today 14:37.
+                    ' This keeps the time cut to whole minutes, on the date 1/1/0001. For example,
+                    ' 14:37:52 becomes 14:37.
                     mLastTime = Now.ToShortTimeString
                     mUserName = mCommon.get_Config("Calritro Email Import").UserName
                     mPassword = mCommon.get_Config("Calritro Email Import").Password
@@ -302,7 +302,7 @@ Public Class svrEmailReaderWinService
             ' A missing ProfileStatus counts as Active. The list stores the ProfileName value, and
             ' every later registry path is built from it, so that value must match the subkey
             ' name.
-            If CStr(objRegKey.GetValue("ProfileStatus", "Active")) = "Active" Then
+            If objRegKey IsNot Nothing AndAlso CStr(objRegKey.GetValue("ProfileStatus", "Active")) = "Active" Then
                 ListAllActiveProfiles.Add(objRegKey.GetValue("ProfileName", ""))
             End If
         Next
@@ -358,6 +358,7 @@ Public Class svrEmailReaderWinService
         objRegKeyReader = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\VB and VBA Program Settings\calritro\EmailReaderLogin\" & ExecuteProfile)
         objRegKeyReader.SetValue("LastRunTime", Date.Now())
         objRegKeyReader.SetValue("Status", "Executing")
+        objRegKeyReader.Close()
         Dim strProfileName As String
         Dim strLogFullPath As String
 
@@ -395,8 +396,8 @@ Public Class svrEmailReaderWinService
                 ' Inside the daily window a scheduled run happens once per day. It runs when the
                 ' date has moved past mLastDate, or when mShaduler is still set. ServiceStart sets
                 ' mShaduler, so the first tick inside the window always runs.
-                If Now.ToShortTimeString >= mStartingTime.ToShortTimeString _
-                    And Now.ToShortTimeString <= mFinishingTime.ToShortTimeString Then
+                If New TimeSpan(Now.Hour, Now.Minute, 0) >= New TimeSpan(mStartingTime.Hour, mStartingTime.Minute, 0) _
+                    And New TimeSpan(Now.Hour, Now.Minute, 0) <= New TimeSpan(mFinishingTime.Hour, mFinishingTime.Minute, 0) Then
                     If Now.Subtract(mLastDate).Days > 0 Or mShaduler Then
                         mShaduler = True
                         bImmediatly = False
@@ -406,7 +407,7 @@ Public Class svrEmailReaderWinService
                     ' Outside the window, an immediate run fires once mInterval minutes have
                     ' passed since mLastTime. For example, with mLastTime 14:00 and an interval of
                     ' 15, the first run is at 14:15 or later.
-                    If CDate(Now.ToShortTimeString) >= mLastTime.AddMinutes(mInterval) Then
+                    If ((New TimeSpan(Now.Hour, Now.Minute, 0) - mLastTime.TimeOfDay).TotalMinutes + 1440) Mod 1440 >= mInterval Then
                         bImmediatly = True
                         mbInitialTimer = False
                     End If
@@ -429,6 +430,7 @@ Public Class svrEmailReaderWinService
 
                     For Each strSubkey As String In ListAllActiveProfiles
 
+                        strProfile = strSubkey
                         Dim tStatus As String
                         Dim objRegKey = getRegistryKeyData("Software\VB and VBA Program Settings\calritro\EmailReaderLogin\" + strSubkey)
                         tStatus = objRegKey.GetValue("Status", "")
@@ -442,6 +444,7 @@ Public Class svrEmailReaderWinService
                             ListOfActiveProfiles.Add(New FilteredProfilesList With {.ProfName = objRegKey.GetValue("ProfileName", ""),
                                                                         .Status = objRegKey.GetValue("Status", "")})
                         End If
+                        objRegKey.Close()
                     Next
 
                     For Each strSubKey As FilteredProfilesList In ListOfActiveProfiles
@@ -449,6 +452,7 @@ Public Class svrEmailReaderWinService
                         ' Copying the name into a loop-local variable gives each task its own
                         ' profile name.
                         Dim oDealer = strSubKey.ProfName
+                        strProfile = oDealer
                         Task.Factory.StartNew(Sub() DealerwiseOperations(bImmediatly, oDealer))
                         ' Each profile's start is staggered by 5 seconds, so dispatch takes 5
                         ' seconds per profile. For example, 4 profiles keep mbPosting True for
@@ -469,6 +473,7 @@ Public Class svrEmailReaderWinService
             Dim objRegKeyReader As Microsoft.Win32.RegistryKey
             objRegKeyReader = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\VB and VBA Program Settings\calritro\EmailReaderLogin\" & strProfile)
             objRegKeyReader.SetValue("Status", "Not Completed")
+            objRegKeyReader.Close()
         Catch ex As Exception
             EventLog.WriteEntry("Export ended with error: " + ex.Message.ToString & vbNewLine)
             SaveTextToFile("Export ended with error: " + ex.Message.ToString & vbNewLine, mCommon.strLogFilePath, strProfile)
@@ -510,6 +515,7 @@ Public Class svrEmailReaderWinService
             ' SetValue of a Boolean stores the text "True" or "False", which Convert.ToBoolean
             ' reads back. A missing value means the flag is off.
             bAmazonEnabled = Convert.ToBoolean(objRegKey.GetValue("bAmazonEnabled", "False"))
+            objRegKey.Close()
             newTradeMan = New Calritro.APP.Services.ExternalUtilityApiService(serviceNameOrUrl, strDealerCode, DbUserName, UPassword)
             If bAmazonEnabled Then
                 ' optNewTrademan is declared as Object, so ActualRecordsCount below is resolved at
@@ -519,8 +525,10 @@ Public Class svrEmailReaderWinService
                 optNewTrademan = newTradeMan.NewEmailProcesser(0)
             End If
             If (isImmediate) Then
-                If optNewTrademan.ActualRecordsCount = 0 AndAlso mWriteToLog Then
-                    SaveTextToFile(strProfileName & "No Email's to import : " & vbNewLine, mCommon.strLogFilePath, Profile)
+                If optNewTrademan.ActualRecordsCount = 0 Then
+                    If mWriteToLog Then
+                        SaveTextToFile(strProfileName & "No Email's to import : " & vbNewLine, mCommon.strLogFilePath, Profile)
+                    End If
                 Else
                     SaveTextToFile(strProfileName & "Email imported list : " & vbNewLine & optNewTrademan.ActualRecordsCount & vbNewLine, mCommon.strLogFilePath, Profile)
                     SaveTextToFile(strProfileName & "Calritro Email import finished on (Immediate)-------------: " & Now & vbNewLine, mCommon.strLogFilePath, Profile)
@@ -537,6 +545,7 @@ Public Class svrEmailReaderWinService
             ' start time set by DealerwiseOperations.
             objRegKeyReader.SetValue("LastRunTime", Date.Now())
             objRegKeyReader.SetValue("Status", "Completed")
+            objRegKeyReader.Close()
 
         Catch ex As Exception
             SaveTextToFile(strProfileName & ex.Message & vbNewLine, mCommon.strLogFilePath, Profile)
@@ -545,6 +554,7 @@ Public Class svrEmailReaderWinService
             ' on a later tick.
             objRegKeyReader = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\VB and VBA Program Settings\calritro\EmailReaderLogin\" & Profile)
             objRegKeyReader.SetValue("Status", "Not Completed")
+            objRegKeyReader.Close()
         End Try
     End Sub
     Public Function CheckSystemSettingEnabled(ByVal sysSettingID As Integer, ByVal DealrCode As String) As Boolean
