@@ -138,7 +138,7 @@ End Class
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="Get Reference Data", WrapperNamespace:="http://tempuri.org/calritroservices/wsMain", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="GetReferenceData", WrapperNamespace:="http://tempuri.org/calritroservices/wsMain", IsWrapped:=true)>  _
 Public Class GetReferenceData
     
     <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/calritroservices/wsMain", Order:=0)>  _
@@ -163,11 +163,11 @@ End Class
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="Get Reference DataResponse", WrapperNamespace:="http://tempuri.org/calritroservices/wsMain", IsWrapped:=true)>  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="GetReferenceDataResponse", WrapperNamespace:="http://tempuri.org/calritroservices/wsMain", IsWrapped:=true)>  _
 Public Class GetReferenceData1
     
     <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/calritroservices/wsMain", Order:=0),  _
-     System.Xml.Serialization.XmlElementAttribute("Get Reference DataResult")>  _
+     System.Xml.Serialization.XmlElementAttribute("GetReferenceDataResult")>  _
     Public GetReferenceDataResult As System.Data.DataSet
     
     Public Sub New()
