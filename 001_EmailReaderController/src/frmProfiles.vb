@@ -141,7 +141,7 @@ Public Class frmProfiles
 			regKey.Close()
 
 			For Each item As String In sProfileName
-                Dim RegKey1 As RegistryKey = getRegistryKeyPlatformWise(System.Convert.ToString("Software\VB and VBA Program Settings\calritro\EmailReaderLogin\") & item)
+                Dim RegKey1 As RegistryKey = getRegistryKeyPlatformWise("Software\VB and VBA Program Settings\calritro\EmailReaderLogin\" & item)
 				' A missing ProfileStatus counts as "Active". A missing LastRunTime falls back to
 				' a fixed date string parsed under the current culture. DirectCast throws if a
 				' value is stored as anything other than a string.
@@ -198,10 +198,8 @@ Public Class frmProfiles
     ''' </summary>
     Public Function getRegistryKeyPlatformWise(ByVal keyValue As String) As RegistryKey
         Dim key As RegistryKey = Nothing
-        Dim _64bitOS As Object = Environment.Is64BitOperatingSystem
-        Dim _64bitProcess As Object = Environment.Is64BitProcess
         Try
-            If _64bitOS And Not _64bitProcess Then
+            If Environment.Is64BitOperatingSystem And Not Environment.Is64BitProcess Then
                 Dim localKey64 As RegistryKey = RegistryKey.OpenBaseKey(RegistryHive.LocalMachine, RegistryView.Registry64)
                 key = localKey64.OpenSubKey(keyValue)
                 If key Is Nothing Then

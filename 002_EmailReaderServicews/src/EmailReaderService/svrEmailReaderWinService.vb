@@ -243,7 +243,7 @@ Public Class svrEmailReaderWinService
                     Me.Stop()
                 End If
             Catch ex As Exception
-                EventLog.WriteEntry(ex.Message.ToString & Now & vbLf)
+                EventLog.WriteEntry(ex.Message & Now & vbLf)
                 SaveTextToFile(strProfileName + "An Error has Occured While Starting Up " & Now & vbNewLine, mCommon.strLogFilePath, Profile_loopVariable)
                 SaveTextToFile(ex.Message + " " + Now & vbNewLine, mCommon.strLogFilePath, Profile_loopVariable)
             End Try
@@ -255,10 +255,8 @@ Public Class svrEmailReaderWinService
         Dim objAppRegKey As Microsoft.Win32.RegistryKey = Nothing
         ' A 32-bit process on a 64-bit OS reads the 64-bit view first, then falls back to the
         ' 32-bit view. The result is Nothing when the key is absent in both views.
-        Dim Is64bitOS = Environment.Is64BitOperatingSystem
-        Dim Is64bit = Environment.Is64BitProcess
         Try
-            If Is64bitOS And Not Is64bit Then
+            If Environment.Is64BitOperatingSystem And Not Environment.Is64BitProcess Then
                 Dim rKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.RegistryKey.OpenBaseKey(Microsoft.Win32.RegistryHive.LocalMachine, Microsoft.Win32.RegistryView.Registry64)
                 objAppRegKey = rKey.OpenSubKey(keyValue)
                 If objAppRegKey Is Nothing Then
@@ -298,7 +296,7 @@ Public Class svrEmailReaderWinService
         End If
 
         For Each strSubkey As String In sProfileName
-            Dim objRegKey As Microsoft.Win32.RegistryKey = getRegistryKeyData(Convert.ToString("Software\VB and VBA Program Settings\calritro\EmailReaderLogin\") + strSubkey)
+            Dim objRegKey As Microsoft.Win32.RegistryKey = getRegistryKeyData("Software\VB and VBA Program Settings\calritro\EmailReaderLogin\" + strSubkey)
             ' A missing ProfileStatus counts as Active. The list stores the ProfileName value, and
             ' every later registry path is built from it, so that value must match the subkey
             ' name.
@@ -318,12 +316,12 @@ Public Class svrEmailReaderWinService
             Dim strLogFullPath As String
             For Each strProfile As String In ListAllActiveProfiles
 
-                strLogFullPath = Convert.ToString(mCommon.strLogFilePath + "\") + strProfile
+                strLogFullPath = mCommon.strLogFilePath + "\" + strProfile
 
                 If strProfile = "" Then
                     strProfileName = ""
                 Else
-                    strProfileName = Convert.ToString("Profile : ") + strProfile + " - "
+                    strProfileName = "Profile : " + strProfile + " - "
                 End If
 
                 EventLog.WriteEntry(strProfileName + vbLf + "Service stoped at " & Now & vbNewLine)
@@ -468,15 +466,15 @@ Public Class svrEmailReaderWinService
             End If
         Catch ex As System.Exception
             mbPosting = False
-            EventLog.WriteEntry(strProfileName + "Export ended with error: " + ex.Message.ToString & vbNewLine)
-            SaveTextToFile(strProfileName + "Export ended with error: " + ex.Message.ToString & vbNewLine, mCommon.strLogFilePath, strProfile)
+            EventLog.WriteEntry(strProfileName + "Export ended with error: " + ex.Message & vbNewLine)
+            SaveTextToFile(strProfileName + "Export ended with error: " + ex.Message & vbNewLine, mCommon.strLogFilePath, strProfile)
             Dim objRegKeyReader As Microsoft.Win32.RegistryKey
             objRegKeyReader = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\VB and VBA Program Settings\calritro\EmailReaderLogin\" & strProfile)
             objRegKeyReader.SetValue("Status", "Not Completed")
             objRegKeyReader.Close()
         Catch ex As Exception
-            EventLog.WriteEntry("Export ended with error: " + ex.Message.ToString & vbNewLine)
-            SaveTextToFile("Export ended with error: " + ex.Message.ToString & vbNewLine, mCommon.strLogFilePath, strProfile)
+            EventLog.WriteEntry("Export ended with error: " + ex.Message & vbNewLine)
+            SaveTextToFile("Export ended with error: " + ex.Message & vbNewLine, mCommon.strLogFilePath, strProfile)
             Dim objRegKeyReader As Microsoft.Win32.RegistryKey
             objRegKeyReader = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\VB and VBA Program Settings\calritro\EmailReaderLogin\" & strProfile)
             objRegKeyReader.SetValue("Status", "Not Completed")
@@ -491,7 +489,7 @@ Public Class svrEmailReaderWinService
         If Profile = "" Then
             strProfileName = ""
         Else
-            strProfileName = Convert.ToString("Profile : ") + Profile + " - "
+            strProfileName = "Profile : " + Profile + " - "
         End If
 
         Try
