@@ -73,8 +73,8 @@ Public Module modMain
                 Application.Run()
             End If
         Catch ex As Exception
-            ' Style 16 shows the critical icon. End then terminates the process at once.
-            MsgBox(ex.Message.ToString, 16)
+            ' End terminates the process at once.
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             End
         End Try
 
@@ -272,7 +272,7 @@ Public Module modMain
             End If
         Catch ex As Exception
             ' Failures are reported to the user instead of being rethrown.
-            MsgBox("Unable to stop service." & vbNewLine & "Please stop service manually", 64, "Calritro Prepay Connection Import")
+            MsgBox("Unable to stop service." & vbNewLine & "Please stop service manually", MsgBoxStyle.Information, "Calritro Prepay Connection Import")
         End Try
     End Sub
 
@@ -316,7 +316,7 @@ Public Module modMain
                 MessageBox.Show("Service started successfully.")
             End If
         Catch ex As Exception
-            MsgBox("Unable to start service." & vbNewLine & "Please start service manually", 64, "Calritro Prepay Connection Import")
+            MsgBox("Unable to start service." & vbNewLine & "Please start service manually", MsgBoxStyle.Information, "Calritro Prepay Connection Import")
         End Try
     End Sub
 
