@@ -445,13 +445,13 @@ Public Class svrEmailReaderWinService
                         objRegKey.Close()
                     Next
 
-                    For Each strSubKey As FilteredProfilesList In ListOfActiveProfiles
+                    For Each oProfile As FilteredProfilesList In ListOfActiveProfiles
 
                         ' Copying the name into a loop-local variable gives each task its own
                         ' profile name.
-                        Dim oDealer = strSubKey.ProfName
-                        strProfile = oDealer
-                        Task.Factory.StartNew(Sub() DealerwiseOperations(bImmediatly, oDealer))
+                        Dim sProfName = oProfile.ProfName
+                        strProfile = sProfName
+                        Task.Factory.StartNew(Sub() DealerwiseOperations(bImmediatly, sProfName))
                         ' Each profile's start is staggered by 5 seconds, so dispatch takes 5
                         ' seconds per profile. For example, 4 profiles keep mbPosting True for
                         ' about 20 seconds.
