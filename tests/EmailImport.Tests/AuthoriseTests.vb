@@ -4,8 +4,8 @@ Imports Microsoft.Win32
 Imports Xunit
 
 ''' <summary>
-''' The Authorise/Setup form (frmAuthorise, the real form in this process): job C8, against the back
-''' end stand-in that BackendFixture starts on a free port of its own with a scratch data folder (user
+''' The Authorise/Setup form (frmAuthorise, the real form in this process), against the back end
+''' stand-in that BackendFixture starts on a free port of its own with a scratch data folder (user
 ''' admin, password "secret", dealer D1). Profile keys go to HKLM under MONO_REGISTRY_PATH.
 ''' </summary>
 <Collection("Registry settings")>
@@ -48,7 +48,7 @@ Public Class AuthoriseTests
     End Function
 
     <Fact>
-    Public Sub C8_EmptyFieldOrWrongPassword_GivesAMessage_AndSavesNothing()
+    Public Sub EmptyFieldOrWrongPassword_GivesAMessage_AndSavesNothing()
         Fill("", "secret")
         Assert.Equal({"Please enter the dealer code."}, Authorise())
         Assert.Null(Registry.LocalMachine.OpenSubKey(ProfilesKey & profile))
@@ -61,7 +61,7 @@ Public Class AuthoriseTests
     End Sub
 
     <Fact>
-    Public Sub C8_GoodDetails_SaveTheProfile_ShownInProfileSettings_AndOpenSettings()
+    Public Sub GoodDetails_SaveTheProfile_ShownInProfileSettings_AndOpenSettings()
         Fill("D1", "secret")
         Assert.Empty(Authorise())
 

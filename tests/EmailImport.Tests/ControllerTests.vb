@@ -10,10 +10,10 @@ Imports Microsoft.Win32
 Imports Xunit
 
 ''' <summary>
-''' The tray controller's Profile Settings (frmProfiles, the real form in this process): jobs C5, C6
-''' and C7. Each test writes two profiles of its own under HKLM, so run the tests with
-''' MONO_REGISTRY_PATH set to a scratch folder, under Xvfb (xvfb-run). The confirmations that the form
-''' asks are answered Yes through FormDriver.
+''' The tray controller's Profile Settings (frmProfiles, the real form in this process). Each test
+''' writes two profiles of its own under HKLM, so run the tests with MONO_REGISTRY_PATH set to a
+''' scratch folder, under Xvfb (xvfb-run). The confirmations that the form asks are answered Yes
+''' through FormDriver.
 ''' </summary>
 <Collection("Registry settings")>
 Public Class ProfileSettingsTests
@@ -77,7 +77,7 @@ Public Class ProfileSettingsTests
     End Sub
 
     <Fact>
-    Public Sub C5_ProfileSettings_ListsTheProfiles_AndTheSelectedRowFillsThePanel()
+    Public Sub ProfileSettings_ListsTheProfiles_AndTheSelectedRowFillsThePanel()
         OpenProfiles()
 
         Assert.Equal({FirstUrl, "D1", "Active"}, {"ServerPath", "DealerCode", "RunningStatus"}.Select(Function(c) CStr(Row(first).Cells(c).Value)))
@@ -90,7 +90,7 @@ Public Class ProfileSettingsTests
     End Sub
 
     <Fact>
-    Public Sub C6_DeactivateAndActivate_FlipTheStatus_InRegistryAndGrid()
+    Public Sub DeactivateAndActivate_FlipTheStatus_InRegistryAndGrid()
         OpenProfiles()
 
         SelectRow(first)
@@ -106,7 +106,7 @@ Public Class ProfileSettingsTests
     End Sub
 
     <Fact>
-    Public Sub C7_Delete_RemovesTheKeyAndTheRow()
+    Public Sub Delete_RemovesTheKeyAndTheRow()
         OpenProfiles()
 
         SelectRow(second)
@@ -118,7 +118,7 @@ Public Class ProfileSettingsTests
 End Class
 
 ''' <summary>
-''' The tray itself: jobs C1 and C13. EmailReaderController.exe runs as a process from a copy of its
+''' The tray itself. EmailReaderController.exe runs as a process from a copy of its
 ''' files, from their folder as its start command does, on the tests' display with Debian's trayer as
 ''' the system tray; xdotool finds the tray and clicks. The controller ends at once when another one is
 ''' running, so these tests run one at a time (and with no other controller on the display).
@@ -127,7 +127,7 @@ End Class
 Public Class TrayTests
 
     <Fact>
-    Public Sub C1_TrayStart_ShowsTheIconAndItsMenu_AndLogsInAtTheBackEnd()
+    Public Sub TrayStart_ShowsTheIconAndItsMenu_AndLogsInAtTheBackEnd()
         ' The menu as modMain builds it: GetServiceStatus addresses the items by these positions.
         Dim modMainType As Type = GetType(modMain)
         Dim menu As New ContextMenu()
@@ -144,7 +144,7 @@ Public Class TrayTests
     End Sub
 
     <Fact>
-    Public Sub C13_Exit_RemovesTheIconAndEndsTheProgram_WhichStaysUpWithoutABackEnd()
+    Public Sub Exit_RemovesTheIconAndEndsTheProgram_WhichStaysUpWithoutABackEnd()
         Using tray As New TrayRun(withBackEnd:=False)
             Assert.True(tray.WaitForIcon(True), "No icon in the tray.")
             ' The start-up login has failed by now (nothing listens at its address).

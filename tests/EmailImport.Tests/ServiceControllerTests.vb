@@ -7,7 +7,7 @@ Imports Microsoft.Win32
 Imports Xunit
 
 ''' <summary>
-''' The controller's service commands (jobs C1's status, C2, C3, C4) through its own code: modMain's
+''' The controller's service commands and the status they show, through its own code: modMain's
 ''' tray menu, as CreateMenu builds it, and the Settings window's Start Service and Stop Service
 ''' buttons, in this process on the test's thread (run under Xvfb). modMain's controller,
 ''' New ServiceController("Calritro Email Import"), runs the real EmailReaderServicews.exe (beside the
@@ -117,7 +117,7 @@ Public Class ServiceControllerTests
     End Function
 
     <Fact>
-    Public Sub C2_C4_StartInTheTrayMenu_StartsTheService_AndTheMenuTurnsToRunning_WithPauseAndContinueHidden()
+    Public Sub StartInTheTrayMenu_StartsTheService_AndTheMenuTurnsToRunning_WithPauseAndContinueHidden()
         Assert.Equal({"Service started successfully."}, Command(Sub() menu.MenuItems(3).PerformClick()))
 
         run.WaitForLog(profile, "Email Import Service Started", 30)
@@ -125,7 +125,7 @@ Public Class ServiceControllerTests
     End Sub
 
     <Fact>
-    Public Sub C3_StopInTheTrayMenu_StopsTheService_AndTheMenuGoesBackToStopped()
+    Public Sub StopInTheTrayMenu_StopsTheService_AndTheMenuGoesBackToStopped()
         Command(Sub() menu.MenuItems(3).PerformClick())
         TickUntilEnabled(0)
 
@@ -136,7 +136,7 @@ Public Class ServiceControllerTests
     End Sub
 
     <Fact>
-    Public Sub C2_C3_StartAndStopServiceInTheSettingsWindow_StartAndStopTheService_AndTheMenuFollows()
+    Public Sub StartAndStopServiceInTheSettingsWindow_StartAndStopTheService_AndTheMenuFollows()
         OpenSettings()
 
         Assert.Equal({"Service started successfully."}, Command(Sub() FormDriver.Member(Of Button)(settings, "btnRestartService").PerformClick()))

@@ -122,8 +122,8 @@ Public Class ServiceRun
 End Class
 
 ''' <summary>
-''' Jobs S1 and S3: the service's start and stop, with the start's checks of each profile; and the
-''' daily window that makes a run of job S2 a scheduled one.
+''' The service's start and stop, with the start's checks of each profile; and the daily window
+''' that makes a run a scheduled one.
 ''' </summary>
 <Collection("Registry settings")>
 Public Class ServiceStartStopTests
@@ -253,7 +253,7 @@ Public Class ImportRunFixture
 End Class
 
 ''' <summary>
-''' Job S2, the import run on the timer, and the Amazon choice that the start stores.
+''' The import run on the timer, and the Amazon choice that the start stores.
 ''' </summary>
 <Collection("Registry settings")>
 Public Class ImportRunTests

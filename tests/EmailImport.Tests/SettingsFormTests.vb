@@ -76,7 +76,7 @@ Friend Module FormDriver
 End Module
 
 ''' <summary>
-''' The Settings window (frmSettings, reached from frmAuthorise): jobs C9 to C12. The settings go
+''' The Settings window (frmSettings, reached from frmAuthorise). The settings go
 ''' through mCommon.set_Config/get_Config, HKLM under MONO_REGISTRY_PATH; run with MONO_IOMAP=all, as
 ''' the form builds the log's path with backslashes.
 ''' </summary>
@@ -154,7 +154,7 @@ Public Class SettingsFormTests
     End Function
 
     <Fact>
-    Public Sub C9_Settings_ShowsTheSaved_SavesForGetConfig_AndRefusesABadInterval()
+    Public Sub Settings_ShowsTheSaved_SavesForGetConfig_AndRefusesABadInterval()
         OpenSettings()
         Assert.Equal(New TimeSpan(7, 30, 0), Ctl(Of DateTimePicker)("dtpStartingTime").Value.TimeOfDay)
         Assert.Equal(New TimeSpan(18, 45, 0), Ctl(Of DateTimePicker)("dtpFinishingTime").Value.TimeOfDay)
@@ -182,7 +182,7 @@ Public Class SettingsFormTests
     End Sub
 
     <Fact>
-    Public Sub C10_ViewLog_ShowsTheProfilesLog()
+    Public Sub ViewLog_ShowsTheProfilesLog()
         File.WriteAllText(logFile, "Profile : " & profile & " - started" & vbLf & "Email imported list : " & vbLf & "3" & vbLf)
         OpenSettings()
 
@@ -196,7 +196,7 @@ Public Class SettingsFormTests
     End Sub
 
     <Fact>
-    Public Sub C11_ClearLog_EmptiesTheProfilesLog()
+    Public Sub ClearLog_EmptiesTheProfilesLog()
         File.WriteAllText(logFile, "Profile : " & profile & " - started" & vbLf)
         OpenSettings()
 
@@ -207,7 +207,7 @@ Public Class SettingsFormTests
     End Sub
 
     <Fact>
-    Public Sub C12_Browse_PutsTheChosenFolderInTheBox()
+    Public Sub Browse_PutsTheChosenFolderInTheBox()
         Dim chosen As String = Path.Combine(logFolder, "chosen")
         Directory.CreateDirectory(chosen)
         OpenSettings()
