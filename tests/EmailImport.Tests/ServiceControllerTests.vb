@@ -46,7 +46,7 @@ Public Class ServiceControllerTests
         If String.IsNullOrEmpty(Environment.GetEnvironmentVariable("MONO_REGISTRY_PATH")) OrElse Environment.GetEnvironmentVariable("MONO_IOMAP") <> "all" Then
             Throw New InvalidOperationException("Run these tests with MONO_REGISTRY_PATH set to a scratch folder and MONO_IOMAP=all.")
         End If
-        If ServicePid() <> 0 Then Throw New InvalidOperationException("A service """ & ServiceName & """ already runs (" & LockFile & ").")
+        If ServiceRun.LivePid(LockFile) <> 0 Then Throw New InvalidOperationException("A service """ & ServiceName & """ already runs (" & LockFile & ").")
         Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "EmailReaderServicews.exe")
         Using key As RegistryKey = Registry.LocalMachine.CreateSubKey(ServiceKey)
             key.SetValue("ImagePath", exe)
@@ -79,15 +79,6 @@ Public Class ServiceControllerTests
         Registry.LocalMachine.DeleteSubKeyTree(ServiceKey, False)
         If Not settingsWereThere Then Registry.LocalMachine.DeleteSubKeyTree(SettingsKey, False)
     End Sub
-
-    ''' <summary>
-    ''' The pid in the service's lock file while that process lives, else 0.
-    ''' </summary>
-    Private Shared Function ServicePid() As Integer
-        Dim pid As Integer
-        If File.Exists(LockFile) AndAlso Integer.TryParse(File.ReadAllText(LockFile).Trim(), pid) AndAlso Directory.Exists("/proc/" & pid) Then Return pid
-        Return 0
-    End Function
 
     ''' <summary>
     ''' Runs the command (a menu click or a button), answering OK to its message boxes; their texts.

@@ -57,8 +57,16 @@ Public Class ServiceRun
     End Sub
 
     Public Function IsRunning() As Boolean
+        Return LivePid(lockFile) <> 0
+    End Function
+
+    ''' <summary>
+    ''' The pid in the lock file while that process lives, else 0.
+    ''' </summary>
+    Public Shared Function LivePid(ByVal lockFile As String) As Integer
         Dim pid As Integer
-        Return File.Exists(lockFile) AndAlso Integer.TryParse(File.ReadAllText(lockFile).Trim(), pid) AndAlso Directory.Exists("/proc/" & pid)
+        If File.Exists(lockFile) AndAlso Integer.TryParse(File.ReadAllText(lockFile).Trim(), pid) AndAlso Directory.Exists("/proc/" & pid) Then Return pid
+        Return 0
     End Function
 
     Public Sub [Stop]()
@@ -69,9 +77,8 @@ Public Class ServiceRun
     ''' SIGTERM to the lock file's pid, as mono-service takes a stop; waits for the process to end.
     ''' </summary>
     Public Shared Sub StopByLockFile(ByVal lockFile As String)
-        If Not File.Exists(lockFile) Then Return
-        Dim pid As Integer
-        If Not Integer.TryParse(File.ReadAllText(lockFile).Trim(), pid) Then Return
+        Dim pid As Integer = LivePid(lockFile)
+        If pid = 0 Then Return
         Process.Start("kill", "-TERM " & pid).WaitForExit()
         Dim deadline As DateTime = DateTime.UtcNow.AddSeconds(20)
         Do While Directory.Exists("/proc/" & pid) AndAlso DateTime.UtcNow < deadline
@@ -175,9 +182,8 @@ Public Class ServiceStartStopTests
         Do While window Is Nothing
             Dim minute As DateTime = Today.AddMinutes(Math.Floor(Now.TimeOfDay.TotalMinutes))
             Dim soon As String() = {shown(minute), shown(minute.AddMinutes(1)), shown(minute.AddMinutes(2))}
-            For away As Integer = 3 To 1439
+            For away As Integer = 3 To If(minute.AddMinutes(2).Date = Today, 1439, 0)
                 Dim before As DateTime = minute.AddMinutes(-away), after As DateTime = minute.AddMinutes(away)
-                If minute.AddMinutes(2).Date <> Today Then Exit For
                 If before.Date = Today AndAlso soon.All(Function(text) String.CompareOrdinal(shown(before), text) > 0) Then window = {before, Today.AddMinutes(1439)}
                 If after.Date = Today AndAlso soon.All(Function(text) String.CompareOrdinal(shown(after), text) < 0) Then window = {Today, after}
                 If window IsNot Nothing Then Exit For
