@@ -96,9 +96,10 @@ Public Module modMain
     Private Sub SetUpTimer()
 
         Try
-            ' Elapsed is marshalled through a hidden control created on this thread, so
-            ' GetServiceStatus runs on the thread that owns the menu and icon. mobTimer_Elapsed
-            ' drops a failing tick's exception, so it reaches no error dialog and later ticks go on.
+            ' Elapsed is marshalled through a hidden control whose handle (read below) is made on
+            ' this thread, so GetServiceStatus runs on the thread that owns the menu and icon.
+            ' mobTimer_Elapsed drops a failing tick's exception, so it reaches no error dialog and
+            ' later ticks go on.
             mobTimer = New System.Timers.Timer()
             Dim oSync As New Control
             oSync.Visible = False
